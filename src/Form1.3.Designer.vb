@@ -1056,6 +1056,8 @@ Partial Class Form1
         NumericUpDown37.Maximum = New Decimal(New Integer() {15, 0, 0, 0})
         NumericUpDown37.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
         NumericUpDown37.Name = "NumericUpDown37"
+        TrackBar16.Maximum = 15
+        TrackBar16.Minimum = 1
         NumericUpDown37.Value = New Decimal(New Integer() {15, 0, 0, 0})
         ''
         ''NumericUpDown38
@@ -1088,8 +1090,6 @@ Partial Class Form1
         ''TrackBar16
         ''
         resources.ApplyResources(TrackBar16, "TrackBar16")
-        TrackBar16.Maximum = 15
-        TrackBar16.Minimum = 1
         TrackBar16.Name = "TrackBar16"
         TrackBar16.TabStop = False
         TrackBar16.TickStyle = System.Windows.Forms.TickStyle.None

@@ -561,6 +561,8 @@ Partial Class Form1
         Me.NumericUpDown18.Maximum = New Decimal(New Integer() {15, 0, 0, 0})
         Me.NumericUpDown18.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
         Me.NumericUpDown18.Name = "NumericUpDown18"
+        Me.TrackBar12.Maximum = 15
+        Me.TrackBar12.Minimum = 1
         Me.NumericUpDown18.Value = New Decimal(New Integer() {15, 0, 0, 0})
         resources.ApplyResources(Me.NumericUpDown19, "NumericUpDown19")
         Me.NumericUpDown19.Maximum = New Decimal(New Integer() {511, 0, 0, 0})
@@ -581,8 +583,6 @@ Partial Class Form1
         Me.TrackBar11.TickStyle = System.Windows.Forms.TickStyle.None
         Me.TrackBar11.Value = 2
         resources.ApplyResources(Me.TrackBar12, "TrackBar12")
-        Me.TrackBar12.Maximum = 15
-        Me.TrackBar12.Minimum = 1
         Me.TrackBar12.Name = "TrackBar12"
         Me.TrackBar12.TabStop = False
         Me.TrackBar12.TickStyle = System.Windows.Forms.TickStyle.None

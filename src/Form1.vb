@@ -570,32 +570,7 @@ Partial Public Class Form1
     Dim C1F0 As Integer
     Dim C1F1 As Integer
     Dim C1F2 As Integer
-    Dim C1F4 As Integer
-    Dim C1F5 As Integer
-    Dim C1F6 As Integer
-    Dim C1F7 As Integer
     Dim C1Fx As Integer
-    Dim C1F8 As Integer
-    Dim C1F9 As Integer
-    Dim C1F10 As Integer
-    Dim C1F11 As Integer
-    Dim C1F12 As Integer
-    Dim C1F13 As Integer
-    Dim C1F14 As Integer
-    Dim C1F15 As Integer
-    Dim C1F16 As Integer
-    Dim C1F17 As Integer
-    Dim C1F18 As Integer
-    Dim C1F19 As Integer
-    Dim C1F20 As Integer
-    Dim C1F21 As Integer
-    Dim C1F22 As Integer
-    Dim C1F23 As Integer
-    Dim C1F24 As Integer
-    Dim C1F25 As Integer
-    Dim C1F26 As Integer
-    Dim C1F27 As Integer
-    Dim C1F28 As Integer
     Dim C2F0 As Integer
     Dim C2F1 As Integer
     Dim C2F2 As Integer
@@ -744,4 +719,17 @@ Partial Public Class Form1
     ''' or For Each on it before then throws NullReferenceException.
     ''' </summary>
     Dim myUsbSerialDevices As List(Of UsbSerialDevices)
+    ''' <summary>
+    ''' Opstarten: het locgeheugen DataGridView5 (rij = adres 0..10000, kolom 0 snelheid, 1 richting, 2..30 F0..F28).
+    ''' </summary>
+    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Dim LocGeheugen As New DataTable
+        For Kolom = 0 To 30
+            LocGeheugen.Columns.Add("Kolom" & Kolom, GetType(Object)).DefaultValue = 0
+        Next
+        For Adres = 0 To 10000
+            LocGeheugen.Rows.Add()
+        Next
+        DataGridView5.DataSource = LocGeheugen
+    End Sub
 End Class

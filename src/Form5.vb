@@ -1,0 +1,3 @@
+Public Class Form5
+    Inherits Form
+End Class

@@ -1,0 +1,3 @@
+Public Class Form8
+    Inherits Form
+End Class
