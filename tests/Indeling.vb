@@ -1,0 +1,17 @@
+''' <summary>Testhulp voor de schermindeling.</summary>
+Public Module Indeling
+    ''' <summary>
+    ''' Geen twee zichtbare besturingselementen van één houder overlappen elkaar en elke zichtbare knop
+    ''' heeft een tekst; hetzelfde in elk zichtbaar paneel daarbinnen.
+    ''' </summary>
+    Public Sub ControleerIndeling(houder As Control)
+        Dim zichtbaar = houder.Controls.Cast(Of Control)().Where(Function(c) c.Visible).ToList()
+        For i = 0 To zichtbaar.Count - 1
+            If TypeOf zichtbaar(i) Is Button Then Assert.False(String.IsNullOrWhiteSpace(zichtbaar(i).Text), zichtbaar(i).Name & " heeft geen tekst")
+            For j = i + 1 To zichtbaar.Count - 1
+                Assert.False(zichtbaar(i).Bounds.IntersectsWith(zichtbaar(j).Bounds), zichtbaar(i).Name & " overlapt " & zichtbaar(j).Name)
+            Next
+            If TypeOf zichtbaar(i) Is Panel Then ControleerIndeling(zichtbaar(i))
+        Next
+    End Sub
+End Module
