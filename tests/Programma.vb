@@ -59,4 +59,15 @@ Public Module Programma
             Thread.Sleep(10)
         Loop While DateTime.Now < einde
     End Sub
+
+    ''' <summary>Laat de berichtenlus lopen tot de voorwaarde geldt, hoogstens ms milliseconden.</summary>
+    Public Function WachtTot(voorwaarde As Func(Of Boolean), Optional ms As Integer = 5000) As Boolean
+        Dim einde = DateTime.Now.AddMilliseconds(ms)
+        Do
+            Application.DoEvents()
+            If voorwaarde() Then Return True
+            Thread.Sleep(10)
+        Loop While DateTime.Now < einde
+        Return voorwaarde()
+    End Function
 End Module
