@@ -9,11 +9,27 @@ Imports System.Management
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private Sub AansluitenCentraleToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GegevensCentraleToolStripMenuItem.Click
+    Private Sub AansluitenCentraleToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GegevensCentraleToolStripMenuItem.Click, AansluitenCentraleToolStripMenuItem.Click
 
         ' The licence line joins the serial number and the software version, so serial 1234 with
         ' software 2.1 shows "CS-1234-2.1".
         MessageBox.Show("Gegevens verbonden centrale:" & vbCrLf & vbCrLf & "Verbonden USB poort: " & SerialPort1.PortName & vbCrLf & vbCrLf & "Digitaal protocol: DCC28 / DC128" & vbCrLf & "Ingangsspanning: 18V" & vbCrLf & "Max. uitgangstroom: 2A" & vbCrLf & "Centrale software: V" & CentraleSoftware & vbCrLf & "Centrale S/N: " & SerieNummer & vbCrLf & vbCrLf & vbCrLf & "Verkregen licentie: CS-" & SerieNummer & "-" & CentraleSoftware, "BelreVel")
+    End Sub
+
+    Private Sub AansluitenKeerlusToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AansluitenKeerlusToolStripMenuItem1.Click
+        Form6.Show()
+    End Sub
+
+    Private Sub SpoorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SpoorToolStripMenuItem.Click
+        MessageBox.Show("Aansluiten pendelautomaat 1 spoor:" & vbCrLf & vbCrLf & "❶ Sluit het pendelspoor aan op de MAIN uitgang van de centrale. De pendel rijdt de loc van controller 1 heen en terug over hetzelfde spoor." & vbCrLf & "❷ Sluit de seindecoder van sein 1 en sein 3 aan op het eerste decodernummer en die van sein 2 en sein 4 op het tweede decodernummer. Sein 1 en 2 worden gezet bij vertrek, sein 3 en 4 bij het keren." & vbCrLf & "❸ Relais 1 (uitgang 44) en relais 2 (uitgang 45) van de centrale schakelen bij vertrek en bij het keren zoals aangevinkt, bijvoorbeeld voor een onderbreking in het spoor." & vbCrLf & "❹ De blokken werken op tijd, er zijn geen terugmelders nodig." & vbCrLf & vbCrLf & "Kies op het scherm van de pendelautomaat '1 Spoor'.", "BelreVel")
+    End Sub
+
+    Private Sub SporenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SporenToolStripMenuItem.Click
+        MessageBox.Show("Aansluiten pendelautomaat 2 sporen:" & vbCrLf & vbCrLf & "❶ Sluit beide sporen aan op de MAIN uitgang van de centrale. De pendel rijdt de loc van controller 1 heen over het ene spoor en terug over het andere spoor." & vbCrLf & "❷ Sluit de seindecoder van sein 1 en sein 3 aan op het eerste decodernummer en die van sein 2 en sein 4 op het tweede decodernummer. Sein 1 en 2 worden gezet bij vertrek, sein 3 en 4 bij het keren." & vbCrLf & "❸ Relais 1 (uitgang 44) en relais 2 (uitgang 45) van de centrale schakelen bij vertrek en bij het keren zoals aangevinkt, bijvoorbeeld voor de wissels of een onderbreking tussen de sporen." & vbCrLf & "❹ De blokken werken op tijd, er zijn geen terugmelders nodig." & vbCrLf & vbCrLf & "Kies op het scherm van de pendelautomaat '2 Sporen'. Zie ook Hulp > Aansluiten keerlus.", "BelreVel")
+    End Sub
+
+    Private Sub OverRailEssentialToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OverRailEssentialToolStripMenuItem.Click
+        MessageBox.Show(My.Application.Info.Title & vbCrLf & "Versie " & My.Application.Info.Version.ToString & vbCrLf & vbCrLf & "Besturing van de modelbaan via de centrale.", "BelreVel")
     End Sub
 
 
@@ -151,6 +167,13 @@ Partial Public Class Form1
                 End If
             End If
         End If
+    End Sub
+
+    Private Sub Button139_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button139.Click
+        ' Acknowledges the power-supply alarm that Timer18 shows.
+        Button139.Visible = False
+        PictureBox126.Visible = False
+        PictureBox127.Visible = False
     End Sub
 
 
@@ -581,6 +604,14 @@ Partial Public Class Form1
         End If
 
 
+    End Sub
+
+    Private Sub PictureBox116_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox116.Click
+        MessageBox.Show("Pendelautomaat starten en stoppen:" & vbCrLf & vbCrLf & "❶ Start kan alleen als de snelheid van controller 1 op 0 staat. Tijdens de pendel zijn de loc keuze, de snelheidsregelaar en de blok instellingen vergrendeld." & vbCrLf & "❷ Stop (lichtrood) beëindigt de pendel en stopt de loc; daarna kan opnieuw worden gestart." & vbCrLf & "❸ Noodstop of de spatiebalk: alle treinen stoppen direct en de pendel stopt." & vbCrLf & vbCrLf & "Dubbeltractie en draadloos besturen zijn niet mogelijk tijdens pendelautomatisering.", "BelreVel")
+    End Sub
+
+    Private Sub PictureBox124_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox124.Click
+        MessageBox.Show("Instellingen pendelautomaat:" & vbCrLf & vbCrLf & "❶ Per blok wordt een snelheid (1 t/m 126) of een tijd in seconden (5 t/m 999) ingesteld." & vbCrLf & "❷ Sein 1 en 2 worden gezet bij vertrek, sein 3 en 4 bij het keren. Sein 3 gebruikt het decodernummer van sein 1, sein 4 dat van sein 2." & vbCrLf & "❸ Relais 1 (uitgang 44) en relais 2 (uitgang 45) schakelen bij vertrek en bij het keren zoals aangevinkt." & vbCrLf & "❹ De knop '1 Spoor' / '2 Sporen' kiest de baan; zie Hulp > Aansluiten pendelautomaat." & vbCrLf & vbCrLf & "Een gele opslaan knop betekent dat de wijzigingen nog niet zijn opgeslagen.", "BelreVel")
     End Sub
 
     ''' <summary>

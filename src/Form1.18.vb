@@ -65,6 +65,23 @@ Partial Public Class Form1
         objWRITER.WriteLine(textline)
         objWRITER.Close()
     End Sub
+    Private Sub Button135_Click(sender As Object, e As EventArgs) Handles Button135.Click
+        ' Switches the track mode and its layout as the PendelAutomaat handler shows them.
+        Button140.BackColor = Color.Khaki
+        If Button135.Text = "2 Sporen" Then
+            Button135.Text = "1 Spoor"
+            PictureBox125.Visible = False
+            PictureBox108.Visible = True
+            Label235.Visible = True
+            Label237.Visible = False
+        Else
+            Button135.Text = "2 Sporen"
+            PictureBox125.Visible = True
+            PictureBox108.Visible = False
+            Label235.Visible = False
+            Label237.Visible = True
+        End If
+    End Sub
     Private Sub TextBox41_TextChanged(sender As Object, e As EventArgs) Handles TextBox41.TextChanged
         Button140.BackColor = Color.Khaki
         ' An empty or non-numeric entry, such as a cleared box, shows the message and resets to 0.

@@ -395,6 +395,57 @@ Partial Public Class Form1
         MessageBox.Show("Docoder adres programmeren:" & vbCrLf & "❶ Schakel de DCC spanning AAN via knop 'Go'," & vbCrLf & "❷ Stel het gewenste accesoire adres in," & vbCrLf & "❸ Druk 3 seconden op de PROG toets van de decoder," & vbCrLf & "❹ Klik op een rode of groene knop voor een opdracht te sturen naar de decoder," & vbCrLf & "❺ De decoder is nu voorzien van gewenste adres." & vbCrLf & vbCrLf & "Sluit de decoder aan op het programmeerspoor voor eventueel CV waardes te wijzigen." & vbCrLf & vbCrLf & " Als het vertreksein apart wordt geschakeld is 'groen-knipper' en 'geel-knipper' niet mogelijk i.v.m. functie knoppen R4 / G4." & vbCrLf & "Deze 2 knoppen veranderen dan ook van tekst als selectie CV5 wordt gewijzigd.", "Rail Esseintials NL")
     End Sub
 
+    ''' <summary>
+    ''' The 'Go' button of the help text: DCC power on with the drive sequence.
+    ''' </summary>
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        SerialPort1.Write("<1 JOIN>")
+        SerialPort1.Write("<Z 0 28 0>")
+        SerialPort1.Write("<Z 0 29 1>")
+        PictureBox37.BackColor = Color.Lime
+        PictureBox38.BackColor = Color.Gray
+    End Sub
+
+    ''' <summary>
+    ''' DCC power off with the programming sequence, as the menus send it.
+    ''' </summary>
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        SerialPort1.Write("<0>")
+        SerialPort1.Write("<Z 0 28 1>")
+        SerialPort1.Write("<Z 0 29 0>")
+        SerialPort1.Write("<Z 0 36 0>")
+        PictureBox37.BackColor = Color.Gray
+        PictureBox38.BackColor = Color.Tomato
+    End Sub
+
+    ''' <summary>
+    ''' Test buttons of the NS663 screen, as Button45..52 on the NS678 screen: after the drive
+    ''' preamble, green sends 1 and red sends 0 to the address in the label of the pair.
+    ''' </summary>
+    Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click, Button13.Click, Button14.Click, Button15.Click, Button16.Click, Button17.Click, Button18.Click, Button19.Click
+        SerialPort1.Write("<1 JOIN>")
+        SerialPort1.Write("<Z 0 28 0>")
+        SerialPort1.Write("<Z 0 29 1>")
+        PictureBox37.BackColor = Color.Lime
+        PictureBox38.BackColor = Color.Gray
+        If sender Is Button12 Then SerialPort1.Write("<a " & Label270.Text & " 1>")
+        If sender Is Button13 Then SerialPort1.Write("<a " & Label270.Text & " 0>")
+        If sender Is Button14 Then SerialPort1.Write("<a " & Label271.Text & " 1>")
+        If sender Is Button15 Then SerialPort1.Write("<a " & Label271.Text & " 0>")
+        If sender Is Button16 Then SerialPort1.Write("<a " & Label272.Text & " 1>")
+        If sender Is Button17 Then SerialPort1.Write("<a " & Label272.Text & " 0>")
+        If sender Is Button18 Then SerialPort1.Write("<a " & Label273.Text & " 1>")
+        If sender Is Button19 Then SerialPort1.Write("<a " & Label273.Text & " 0>")
+    End Sub
+
+    Private Sub NumericUpDown10_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown10.ValueChanged
+        ' The four addresses of the decoder, as NumericUpDown11_ValueChanged fills them.
+        Label270.Text = ((NumericUpDown10.Value - 1) * 4) + 1
+        Label271.Text = Label270.Text + 1
+        Label272.Text = Label270.Text + 2
+        Label273.Text = Label270.Text + 3
+    End Sub
+
     Private Sub NumericUpDown1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown1.ValueChanged
 
         ' Assigning Value inside ValueChanged raises the event again with the clamped number, so

@@ -42,40 +42,7 @@ Partial Public Class Form1
                     For n = 0 To 10000
                         DataGridView5.Rows(n).Cells(0).Value = 0
                     Next
-                    Timer4.Enabled = True
-                    Timer19.Enabled = False
-
-                    PictureBox115.Visible = True
-                    PictureBox114.Visible = False
-                    NumericUpDown31.BackColor = Color.White
-                    NumericUpDown30.BackColor = Color.White
-                    NumericUpDown36.BackColor = Color.White
-                    NumericUpDown33.BackColor = Color.White
-                    NumericUpDown32.BackColor = Color.White
-                    NumericUpDown34.BackColor = Color.White
-                    NumericUpDown27.BackColor = Color.White
-                    NumericUpDown26.BackColor = Color.White
-                    NumericUpDown28.BackColor = Color.White
-
-                    NumericUpDown31.Enabled = True
-                    NumericUpDown30.Enabled = True
-                    NumericUpDown36.Enabled = True
-                    NumericUpDown33.Enabled = True
-                    NumericUpDown32.Enabled = True
-                    NumericUpDown34.Enabled = True
-                    NumericUpDown27.Enabled = True
-                    NumericUpDown26.Enabled = True
-                    NumericUpDown28.Enabled = True
-                    TrackBar2.Enabled = True
-                    ' Focus goes to Button136 before the address and locomotive selectors are
-                    ' enabled again.
-                    Button136.Focus()
-                    ComboBox6.Enabled = True
-                    NumericUpDown2.Enabled = True
-                    ' Sent only after the controls are reset. The direction comes from Dir1, so
-                    ' the stop keeps the direction last loaded for this address instead of
-                    ' resetting it.
-                    SerialPort1.Write("<t 1 " & NumericUpDown2.Value & " 0 " & Dir1 & ">")
+                    Call PendelStoppen()
                 End If
             End If
         End If
@@ -279,6 +246,64 @@ Partial Public Class Form1
             End If
         End If
 
+    End Sub
+
+    ''' <summary>
+    ''' The shuttle part of the Space stop: ends the shuttle run and gives the shuttle screen and
+    ''' controller 1 back, with speed 0 to the loco of NumericUpDown2.
+    ''' </summary>
+    Private Sub PendelStoppen()
+        Timer4.Enabled = True
+        Timer19.Enabled = False
+
+        PictureBox115.Visible = True
+        PictureBox114.Visible = False
+        NumericUpDown31.BackColor = Color.White
+        NumericUpDown30.BackColor = Color.White
+        NumericUpDown36.BackColor = Color.White
+        NumericUpDown33.BackColor = Color.White
+        NumericUpDown32.BackColor = Color.White
+        NumericUpDown34.BackColor = Color.White
+        NumericUpDown27.BackColor = Color.White
+        NumericUpDown26.BackColor = Color.White
+        NumericUpDown28.BackColor = Color.White
+
+        NumericUpDown31.Enabled = True
+        NumericUpDown30.Enabled = True
+        NumericUpDown36.Enabled = True
+        NumericUpDown33.Enabled = True
+        NumericUpDown32.Enabled = True
+        NumericUpDown34.Enabled = True
+        NumericUpDown27.Enabled = True
+        NumericUpDown26.Enabled = True
+        NumericUpDown28.Enabled = True
+        TrackBar2.Enabled = True
+        ' Focus goes to Button136 before the address and locomotive selectors are
+        ' enabled again.
+        Button136.Focus()
+        ComboBox6.Enabled = True
+        NumericUpDown2.Enabled = True
+        ' Sent only after the controls are reset. The direction comes from Dir1, so
+        ' the stop keeps the direction last loaded for this address instead of
+        ' resetting it.
+        SerialPort1.Write("<t 1 " & NumericUpDown2.Value & " 0 " & Dir1 & ">")
+    End Sub
+
+    Private Sub Button136_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button136.Click
+        ' Stops the shuttle run without the emergency stop and leaves the screen ready to start
+        ' again, as the Space key does.
+        Button134.Enabled = True
+        Button134.BackColor = Color.LimeGreen
+        Button135.Visible = True
+        TrackBar2.Value = 0
+        TextBox12.Text = 0
+        Call PendelStoppen()
+    End Sub
+
+    Private Sub Button138_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button138.Click
+        ' Emergency stop as Button41 that also ends the shuttle run.
+        Button41.PerformClick()
+        Button136.PerformClick()
     End Sub
 
     Private Sub PictureBox85_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox85.Click
