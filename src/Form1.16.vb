@@ -311,7 +311,7 @@ Partial Public Class Form1
                         ' Rijrichting wissel
                         TweeKlik1 = 0 : TweeKlik2 = 0 '
                         ' A direction change always shows speed 0. The speed commands below send
-                        ' 0, or zeroed values under DubbelTractie, with the new direction.
+                        ' 0 with the new direction.
                         Label300.Text = 0 : StelMeterIn(Label300.Text) '
                         '
                         ' Locomotief 2 = rijrichting "Reverse" '
@@ -321,12 +321,12 @@ Partial Public Class Form1
                                 ' With DubbelTractie both controllers are zeroed first, so both
                                 ' trackbars and speed boxes read 0.
                                 If DubbelTractie = 1 Then : TrackBar2.Value = 0 : TrackBar13.Value = 0 : TextBox12.Text = "0" : TextBox4.Text = "0" : End If '
-                                DataGridView5.Rows(CInt(NumericUpDown23.Value)).Cells(1).Value = Dir2 : SerialPort1.Write("<t 1 " & NumericUpDown23.Value & " " & TextBox12.Text & " " & Dir2 & ">") : TextBox4.Text = 0 : TrackBar13.Value = 0 : DataGridView5.Rows(CInt(NumericUpDown23.Value)).Cells(0).Value = TrackBar13.Value '
+                                DataGridView5.Rows(CInt(NumericUpDown23.Value)).Cells(1).Value = Dir2 : SerialPort1.Write("<t 1 " & NumericUpDown23.Value & " " & 0 & " " & Dir2 & ">") : TextBox4.Text = 0 : TrackBar13.Value = 0 : DataGridView5.Rows(CInt(NumericUpDown23.Value)).Cells(0).Value = TrackBar13.Value '
                                 '
             Else '
                                 Button92.BackColor = Color.LightSteelBlue : Button90.BackColor = Color.RoyalBlue : PictureBox95.Visible = False : PictureBox96.Visible = True : Dir2 = 1 '
                                 If DubbelTractie = 1 Then : TrackBar2.Value = 0 : TrackBar13.Value = 0 : TextBox12.Text = "0" : TextBox4.Text = "0" : End If '
-                                DataGridView5.Rows(CInt(NumericUpDown23.Value)).Cells(1).Value = Dir2 : SerialPort1.Write("<t 1 " & NumericUpDown23.Value & " " & TextBox12.Text & " " & Dir2 & ">") : TextBox4.Text = 0 : TrackBar13.Value = 0 : DataGridView5.Rows(CInt(NumericUpDown23.Value)).Cells(0).Value = TrackBar13.Value '
+                                DataGridView5.Rows(CInt(NumericUpDown23.Value)).Cells(1).Value = Dir2 : SerialPort1.Write("<t 1 " & NumericUpDown23.Value & " " & 0 & " " & Dir2 & ">") : TextBox4.Text = 0 : TrackBar13.Value = 0 : DataGridView5.Rows(CInt(NumericUpDown23.Value)).Cells(0).Value = TrackBar13.Value '
                                 '
             End If '
                         End If '

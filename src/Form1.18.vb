@@ -539,6 +539,8 @@ Partial Public Class Form1
                     SerialPort1.Write("<Z 0 45 0>")
                     Button147.BackColor = Color.Tomato
                 End If
+                If CheckBox14.Checked = True Then Relais1 = 1 Else Relais1 = 0
+                If CheckBox13.Checked = True Then Relais2 = 1 Else Relais2 = 0
 
 
                 ' Only signals 1 and 2 are set when the shuttle starts. Each uses the address and

@@ -328,7 +328,7 @@ Partial Public Class Form1
         ' Changing the address ends double traction and clears its speed (TrackBar13, TextBox4),
         ' so the second throttle cannot keep running with the wrong locomotive.
         If DubbelTractie = 1 Then
-            Button81.BackColor = Color.Silver
+            Button81.BackColor = Color.CadetBlue
             DubbelTractie = 0
             TrackBar13.Value = 0
             TextBox4.Text = "0"

@@ -403,9 +403,9 @@ Partial Public Class Form1
             SerialPort1.Write("<t 1 " & NumericUpDown2.Value & " " & 0 & " " & Dir1 & ">")
         End If
         DataGridView5.Rows(NumericUpDown23.Value).Cells(1).Value = Dir2
-        ' The speed sent here comes from TextBox12, which the branch above has just set to "0"
-        ' when DubbelTractie is 1. The command format is "<t 1 address speed direction>".
-        SerialPort1.Write("<t 1 " & NumericUpDown23.Value & " " & (TextBox12.Text) & " " & Dir2 & ">")
+        ' Reversing stops loco 2, as Button27/28 stop loco 1. The command format is
+        ' "<t 1 address speed direction>".
+        SerialPort1.Write("<t 1 " & NumericUpDown23.Value & " " & 0 & " " & Dir2 & ">")
 
         ' The speed is cleared only after the command has gone out. Setting TrackBar13.Value in
         ' code does not raise Scroll, so no second command is sent.
@@ -432,7 +432,7 @@ Partial Public Class Form1
             SerialPort1.Write("<t 1 " & NumericUpDown2.Value & " " & 0 & " " & Dir1 & ">")
         End If
         DataGridView5.Rows(NumericUpDown23.Value).Cells(1).Value = Dir2
-        SerialPort1.Write("<t 1 " & NumericUpDown23.Value & " " & (TextBox12.Text) & " " & Dir2 & ">")
+        SerialPort1.Write("<t 1 " & NumericUpDown23.Value & " " & 0 & " " & Dir2 & ">")
         TextBox4.Text = 0
         TrackBar13.Value = 0
 
