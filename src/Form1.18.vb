@@ -507,6 +507,7 @@ Partial Public Class Form1
             Timer4.Enabled = True
             Timer19.Enabled = False
             Pendel1teller = 0
+            Pendel2teller = 0
             ' Timer19 was disabled a few lines above, so this block always runs. Timer4 ends up
             ' off and Timer19 on.
             If Timer19.Enabled = False Then
@@ -553,5 +554,121 @@ Partial Public Class Form1
             ' Disabling the button prevents a second start command while the shuttle runs.
             Button134.Enabled = False
         End If
+    End Sub
+
+    ''' <summary>
+    ''' One tick a second while the shuttle runs. Pendel1teller counts the ticks of a leg and
+    ''' Pendel2teller the legs (even out, odd back). A leg runs the blocks in order: Blok 1 stands
+    ''' still, then each speed block drives the loco of NumericUpDown2 for the seconds of its time
+    ''' block (Blok 2-3 for Blok 4, Blok 6 for Blok 5, Blok 7 for Blok 9, Blok 10 for Blok 11).
+    ''' Then the loco stops and turns, the signals and relays of the next leg are set and the
+    ''' count starts again as Button134 starts it. The nine boxes are locked, so the sums hold.
+    ''' </summary>
+    Private Sub Timer19_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer19.Tick
+        Pendel1teller = Pendel1teller + 1
+
+        Select Case Pendel1teller
+            Case 1
+                ' Blok 1: the loco stands still; Label232 tells that the run waits.
+                PictureBox114.Visible = True
+                PictureBox115.Visible = False
+                NumericUpDown31.Enabled = False
+                NumericUpDown30.Enabled = False
+                NumericUpDown36.Enabled = False
+                NumericUpDown33.Enabled = False
+                NumericUpDown32.Enabled = False
+                NumericUpDown34.Enabled = False
+                NumericUpDown27.Enabled = False
+                NumericUpDown26.Enabled = False
+                NumericUpDown28.Enabled = False
+                NumericUpDown31.BackColor = Color.Yellow
+                Label232.Visible = True
+
+            Case 1 + NumericUpDown31.Value
+                ' Blok 2-3: departure speed, held for the seconds of Blok 4.
+                Label232.Visible = False
+                NumericUpDown31.BackColor = Color.White
+                NumericUpDown30.BackColor = Color.Yellow
+                NumericUpDown36.BackColor = Color.Yellow
+                SerialPort1.Write("<t 1 " & NumericUpDown2.Value & " " & NumericUpDown30.Value & " " & Dir1 & ">")
+
+            Case 1 + NumericUpDown31.Value + NumericUpDown36.Value
+                ' Blok 6: running speed, held for the seconds of Blok 5.
+                NumericUpDown30.BackColor = Color.White
+                NumericUpDown36.BackColor = Color.White
+                NumericUpDown32.BackColor = Color.Yellow
+                NumericUpDown33.BackColor = Color.Yellow
+                SerialPort1.Write("<t 1 " & NumericUpDown2.Value & " " & NumericUpDown32.Value & " " & Dir1 & ">")
+
+            Case 1 + NumericUpDown31.Value + NumericUpDown36.Value + NumericUpDown33.Value
+                ' Blok 7: braking speed, held for the seconds of Blok 9.
+                NumericUpDown32.BackColor = Color.White
+                NumericUpDown33.BackColor = Color.White
+                NumericUpDown34.BackColor = Color.Yellow
+                NumericUpDown27.BackColor = Color.Yellow
+                SerialPort1.Write("<t 1 " & NumericUpDown2.Value & " " & NumericUpDown34.Value & " " & Dir1 & ">")
+
+            Case 1 + NumericUpDown31.Value + NumericUpDown36.Value + NumericUpDown33.Value + NumericUpDown27.Value
+                ' Blok 10: arrival speed, held for the seconds of Blok 11.
+                NumericUpDown34.BackColor = Color.White
+                NumericUpDown27.BackColor = Color.White
+                NumericUpDown26.BackColor = Color.Yellow
+                NumericUpDown28.BackColor = Color.Yellow
+                SerialPort1.Write("<t 1 " & NumericUpDown2.Value & " " & NumericUpDown26.Value & " " & Dir1 & ">")
+
+            Case 1 + NumericUpDown31.Value + NumericUpDown36.Value + NumericUpDown33.Value + NumericUpDown27.Value + NumericUpDown28.Value
+                ' End of the leg: the loco stops and turns, stored as Button27/28 store it.
+                NumericUpDown26.BackColor = Color.White
+                NumericUpDown28.BackColor = Color.White
+                If Dir1 = 1 Then
+                    Dir1 = 0
+                    Button27.BackColor = Color.RoyalBlue
+                    Button28.BackColor = Color.LightSteelBlue
+                Else
+                    Dir1 = 1
+                    Button28.BackColor = Color.RoyalBlue
+                    Button27.BackColor = Color.LightSteelBlue
+                End If
+                DataGridView5.Rows(NumericUpDown2.Value).Cells(1).Value = Dir1
+                SerialPort1.Write("<t 1 " & NumericUpDown2.Value & " 0 " & Dir1 & ">")
+
+                ' The way back takes signals 3/4 and the relays of CheckBox16/15, the way out
+                ' signals 1/2 and the relays of CheckBox14/13, as Button134 sets them.
+                Pendel2teller = Pendel2teller + 1
+                If Pendel2teller Mod 2 = 1 Then
+                    If CheckBox16.Checked = True Then Relais1 = 1 Else Relais1 = 0
+                    If CheckBox15.Checked = True Then Relais2 = 1 Else Relais2 = 0
+                Else
+                    If CheckBox14.Checked = True Then Relais1 = 1 Else Relais1 = 0
+                    If CheckBox13.Checked = True Then Relais2 = 1 Else Relais2 = 0
+                End If
+                If Relais1 = 1 Then
+                    SerialPort1.Write("<Z 0 44 1>")
+                    Button146.BackColor = Color.Lime
+                Else
+                    SerialPort1.Write("<Z 0 44 0>")
+                    Button146.BackColor = Color.Tomato
+                End If
+                If Relais2 = 1 Then
+                    SerialPort1.Write("<Z 0 45 1>")
+                    Button147.BackColor = Color.Lime
+                Else
+                    SerialPort1.Write("<Z 0 45 0>")
+                    Button147.BackColor = Color.Tomato
+                End If
+                If Pendel2teller Mod 2 = 1 Then
+                    SerialPort1.Write("<a " & Sein3PendelAdres & " " & SelectPendel3Groen1Rood0 & ">")
+                    SerialPort1.Write("<a " & Sein4PendelAdres & " " & SelectPendel4Groen1Rood0 & ">")
+                Else
+                    SerialPort1.Write("<a " & Sein1PendelAdres & " " & SelectPendel1Groen1Rood0 & ">")
+                    SerialPort1.Write("<a " & Sein2PendelAdres & " " & SelectPendel2Groen1Rood0 & ">")
+                End If
+
+                Pendel1teller = 0
+                If CheckBox17.Checked = True Then
+                    Pendel1teller = -4
+                    My.Computer.Audio.Play("Signaal2.wav", AudioPlayMode.Background)
+                End If
+        End Select
     End Sub
 End Class
