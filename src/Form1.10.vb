@@ -563,24 +563,8 @@ Partial Public Class Form1
         Timer5.Enabled = False
         Timer19.Enabled = False
 
-        Dim Lezenstanden As System.IO.StreamReader
-        DataGridView1.ColumnCount = 3
-        DataGridView1.RowCount = 200
-        Dim nieuweRij As String
-        Dim Ingelezenevelden() As String
-        ' The path is relative to the current working directory. If the file is missing, the
-        ' StreamReader constructor throws.
-        Lezenstanden = New System.IO.StreamReader("tractiematerieel.txt", True)
-        ' Clear drops the 200 rows set just above, so afterwards the grid only holds the lines
-        ' from the file.
-        DataGridView1.Rows.Clear() 'clear the grid
-        While Lezenstanden.Peek <> -1
-            nieuweRij = Lezenstanden.ReadLine()
-            ' Each line is split on ";" in the same layout that Button93_Click writes.
-            Ingelezenevelden = Split(nieuweRij, ";") 'split the incoming data
-            DataGridView1.Rows.Add(Ingelezenevelden) 'add the text
-        End While
-        Lezenstanden.Close()
+        ' Each line is split on ";" in the same layout that Button93_Click writes.
+        BestandInlezen(DataGridView1, "tractiematerieel.txt", 4)
 
         ' TextBox6 holds a 1-based row number. Row 0 of the grid is shown first.
         TextBox6.Text = 1
@@ -589,6 +573,29 @@ Partial Public Class Form1
         ' This must come after TextBox3 is filled, because that assignment fires
         ' TextBox3_TextChanged and turns the button Khaki.
         Button93.BackColor = Color.White
+    End Sub
+
+    ''' <summary>
+    ''' Reads a data file into a grid, one row per line, split on ";". Used at start and when
+    ''' Locs beheren and Sein aspecten namen open. Kolommen must count every part of a line, the
+    ''' empty one after its last ";" too: Mono's grid throws on more values than columns.
+    ''' </summary>
+    Private Sub BestandInlezen(Tabel As DataGridView, Bestand As String, Kolommen As Integer)
+        Dim Lezenstanden As System.IO.StreamReader
+        Tabel.ColumnCount = Kolommen
+        Dim nieuweRij As String
+        Dim Ingelezenevelden() As String
+        ' The path is relative to the current working directory. If the file is missing, the
+        ' StreamReader constructor throws.
+        Lezenstanden = New System.IO.StreamReader(Bestand, True)
+        ' Afterwards the grid only holds the lines from the file.
+        Tabel.Rows.Clear() 'clear the grid
+        While Lezenstanden.Peek <> -1
+            nieuweRij = Lezenstanden.ReadLine()
+            Ingelezenevelden = Split(nieuweRij, ";") 'split the incoming data
+            Tabel.Rows.Add(Ingelezenevelden) 'add the text
+        End While
+        Lezenstanden.Close()
     End Sub
 
     Private Sub TextBox3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox3.TextChanged

@@ -470,18 +470,8 @@ Partial Public Class Form1
         Timer5.Enabled = False
         Timer19.Enabled = False
 
-        DataGridView3.ColumnCount = 12
-        DataGridView3.RowCount = 2
-        ' The second argument makes the reader detect the encoding from a byte order mark. Each
-        ' line becomes one grid row, split on ';'.
-        Dim reader12 As New System.IO.StreamReader("aspecten.txt", True)
-        DataGridView3.Rows.Clear()
-        While reader12.Peek <> -1
-            Dim line = reader12.ReadLine
-            Dim parts() = Split(line, ";")
-            DataGridView3.Rows.Add(parts)
-        End While
-        reader12.Close()
+        ' Each line becomes one grid row, split on ';'.
+        BestandInlezen(DataGridView3, "aspecten.txt", 12)
         ' This needs at least one line in aspecten.txt, or Rows(0) is out of range. These
         ' assignments fire the TextChanged handlers that colour Button5 khaki, so the white reset
         ' must stay after them.

@@ -531,7 +531,8 @@ Partial Public Class Form1
     ''' rijwegen.txt becomes one grid row, split on ";".
     ''' </summary>
     Private Sub Timer15_Tick(sender As Object, e As EventArgs) Handles Timer15.Tick
-        DataGridView2.ColumnCount = 50
+        ' 51: each line's 50 fields end with ";", and Mono's grid throws on more values than columns.
+        DataGridView2.ColumnCount = 51
         DataGridView2.RowCount = 110
 
         Dim file2 As New System.IO.StreamReader("rijwegen.txt", True)

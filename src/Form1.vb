@@ -720,7 +720,9 @@ Partial Public Class Form1
     ''' </summary>
     Dim myUsbSerialDevices As List(Of UsbSerialDevices)
     ''' <summary>
-    ''' Opstarten: het locgeheugen DataGridView5 (rij = adres 0..10000, kolom 0 snelheid, 1 richting, 2..30 F0..F28).
+    ''' Opstarten: het locgeheugen DataGridView5 (rij = adres 0..10000, kolom 0 snelheid, 1 richting, 2..30 F0..F28),
+    ''' de laders Timer12 (instellingen) en Timer15 (rijwegen), Timer10 en Timer4, de locs, aspecten en
+    ''' pendelinstellingen, en de keuzelijsten van de seindecoders en de rijwegen.
     ''' </summary>
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim LocGeheugen As New DataTable
@@ -731,5 +733,24 @@ Partial Public Class Form1
             LocGeheugen.Rows.Add()
         Next
         DataGridView5.DataSource = LocGeheugen
+        Timer12.Enabled = True
+        Timer15.Enabled = True
+        Timer10.Enabled = True
+        Timer4.Enabled = True
+        BestandInlezen(DataGridView1, "tractiematerieel.txt", 4)
+        BestandInlezen(DataGridView3, "aspecten.txt", 12)
+        BestandInlezen(DataGridView6, "pendel.txt", 30)
+        ' NS663: de index is de waarde die Button38 in CV3, CV4 en CV5 schrijft.
+        ComboBox2.Items.AddRange({"Waarde 0 (standaard)", "Waarde 1"})
+        ComboBox3.Items.AddRange({"Waarde 0 (standaard)", "Waarde 1"})
+        ComboBox4.Items.AddRange({"Vertreksein apart (V-Sein)", "Groen-/Geel-knipper (standaard)"})
+        ' NS678/NS680: index 0 schrijft CV8 = 33, index 1 CV8 = 8.
+        ComboBox5.Items.AddRange({"Vertreksein apart (V-Sein)", "Groen-/Geel-knipper (standaard)"})
+        ' De seinaspecten die een rijweg kiest, zoals Rijwegen beheren ze vult.
+        For Each Aspecten In {ComboBox8, ComboBox9, ComboBox10, ComboBox11, ComboBox12, ComboBox13, ComboBox14, ComboBox15}
+            For Kolom = 0 To 7
+                Aspecten.Items.Add(DataGridView3.Rows(0).Cells(Kolom).Value)
+            Next
+        Next
     End Sub
 End Class
