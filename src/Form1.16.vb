@@ -146,7 +146,104 @@ Partial Public Class Form1
             ' Overwritten on each pass, so TextBox34 ends up showing only the last device's name.
             TextBox34.Text = Device.SDeviceManagerName
         Next
+        myUsbSerialDevices = devices
 
+    End Sub
+
+    ''' <summary>
+    ''' Bij het opstarten: verbinden met het eerste apparaat met "CH340" in de naam, als dat er is.
+    ''' </summary>
+    Private Sub VerbindAutomatisch()
+        Button6_Click(Nothing, Nothing)
+        ComboBox1.SelectedIndex = myUsbSerialDevices.FindIndex(Function(Device) Device.SDeviceManagerName.Contains("CH340"))
+        If ComboBox1.SelectedIndex > -1 Then Button10_Click(Nothing, Nothing)
+    End Sub
+
+    Private Sub Button10_Click(sender As Object, e As EventArgs) Handles Button10.Click
+        If ComboBox1.SelectedIndex = -1 Then
+            MessageBox.Show("Er is geen apparaat geselecteerd." & vbNewLine & "Klik op vernieuwen, selecteer het apparaat CH340 en klik dan op verbinden.", "BelreVel")
+            Exit Sub
+        End If
+        VerbindCentrale(myUsbSerialDevices(ComboBox1.SelectedIndex).ComPort)
+    End Sub
+
+    Dim LeesDraad As Threading.Thread
+
+    ''' <summary>
+    ''' Opent SerialPort1 op de poort, verbergt Label3 (verbonden) en vraagt de status van de centrale
+    ''' (&lt;s&gt;, antwoord &lt;i software serienummer&gt;). Daarna leest LeesCentrale de antwoorden.
+    ''' Een eerdere verbinding wordt eerst gesloten.
+    ''' </summary>
+    Private Sub VerbindCentrale(ByVal Poort As String)
+        _continue = False : LeesDraad?.Join() : SerialPort1.Close()
+        SerialPort1.PortName = Poort
+        SerialPort1.ReadTimeout = 500
+        SerialPort1.Open()
+        Label3.Visible = False
+        SerialPort1.Write("<s>")
+        Dim Status() As String = SerialPort1.ReadLine().Trim().Trim("<"c, ">"c).Split(" "c)
+        CentraleSoftware = Status(1)
+        SerieNummer = Status(2)
+        _serialPort = SerialPort1
+        _continue = True
+        LeesDraad = New Threading.Thread(AddressOf LeesCentrale)
+        LeesDraad.IsBackground = True
+        LeesDraad.Start()
+    End Sub
+
+    ''' <summary>
+    ''' Leesdraad: leest de antwoorden van de centrale één voor één tot "&gt;" zolang _continue waar is
+    ''' (Mono kent geen DataReceived) en geeft ze via settextcallback aan de UI-draad.
+    ''' </summary>
+    Private Sub LeesCentrale()
+        While _continue
+            Try
+                receivedData = _serialPort.ReadTo(">").Trim() & ">"
+                BeginInvoke(New settextcallback(AddressOf AntwoordCentrale), receivedData)
+            Catch ex As TimeoutException
+            End Try
+        End While
+    End Sub
+
+    ''' <summary>
+    ''' Een antwoord van de centrale, op de UI-draad: in RichTextBox2 tonen en verwerken.
+    ''' &lt;r cv waarde&gt;: CV gelezen of geschreven, -1 is mislukt (geen decoder); EenCVlezen zegt waar
+    ''' de waarde heen gaat (0 blok lezen, 1 een CV lezen, 3 schrijven). &lt;n 0&gt;: de netvoeding is weg.
+    ''' </summary>
+    Private Sub AntwoordCentrale(ByVal [text] As String)
+        RichTextBox2.AppendText([text] & vbLf)
+        Dim Deel() As String = [text].Trim("<"c, ">"c).Split(" "c)
+        If Deel(0) = "n" Then NetvoedingTeller = NetvoedingTeller + 1
+        If Deel(0) <> "r" Then Exit Sub
+        Dim Waarde As Integer = Deel(Deel.Length - 1)
+        If Waarde = -1 Then
+            If Panel7.Visible = True Then Label116.Visible = True Else Label53.Visible = True
+        ElseIf EenCVlezen = 0 Then
+            Dim Vakken() As NumericUpDown = {NumericUpDown5, NumericUpDown6, NumericUpDown7, NumericUpDown8, NumericUpDown9}
+            Vakken(TimerTeller5).Value = Waarde
+        ElseIf EenCVlezen = 1 Then
+            If Panel7.Visible = True Then NumericUpDown22.Value = Waarde Else NumericUpDown3.Value = Waarde
+        End If
+    End Sub
+
+    Private Sub Form1_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        _continue = False : LeesDraad?.Join()
+    End Sub
+
+    Private Sub VerbindingToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles VerbindingToolStripMenuItem.Click
+        Panel1.Visible = True
+        Panel2.Visible = False
+        Panel3.Visible = False
+        Panel4.Visible = False
+        Panel5.Visible = False
+        Panel6.Visible = False
+        Panel7.Visible = False
+        Panel8.Visible = False
+        Panel9.Visible = False
+        Panel10.Visible = False
+        Panel12.Visible = False
+        Panel13.Visible = False
+        Panel14.Visible = False
     End Sub
 
     Private Sub PictureBox87_Click(sender As Object, e As EventArgs) Handles PictureBox87.Click

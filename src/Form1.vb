@@ -698,9 +698,9 @@ Partial Public Class Form1
     Public Declare Function BlockInput Lib "user32" (ByVal fBlock As Long) As Long
     ''' <summary>
     ''' Shared, so one port object belongs to the class and not to a form instance. It outlives the
-    ''' form and every Form1 sees the same one. It is a separate object from SerialPort1, and
-    ''' Windows opens a COM port for one handle only, so opening both on the same port name makes
-    ''' the second Open throw UnauthorizedAccessException.
+    ''' form and every Form1 sees the same one. Connecting points it at SerialPort1 itself, because
+    ''' Windows opens a COM port for one handle only: a second port object on the same port name
+    ''' would make its Open throw UnauthorizedAccessException.
     ''' </summary>
     Private Shared _serialPort As SerialPort
     ''' <summary>
@@ -752,5 +752,6 @@ Partial Public Class Form1
                 Aspecten.Items.Add(DataGridView3.Rows(0).Cells(Kolom).Value)
             Next
         Next
+        VerbindAutomatisch()
     End Sub
 End Class
