@@ -569,7 +569,7 @@ Partial Public Class Form1
 
         Select Case Pendel1teller
             Case 1
-                ' Blok 1: the loco stands still; Label232 tells that the run waits.
+                ' Blok 1: the loco stands still and Label232 tells that the run waits.
                 PictureBox114.Visible = True
                 PictureBox115.Visible = False
                 NumericUpDown31.Enabled = False
@@ -620,6 +620,7 @@ Partial Public Class Form1
                 ' End of the leg: the loco stops and turns, stored as Button27/28 store it.
                 NumericUpDown26.BackColor = Color.White
                 NumericUpDown28.BackColor = Color.White
+                Label232.Visible = True
                 If Dir1 = 1 Then
                     Dir1 = 0
                     Button27.BackColor = Color.RoyalBlue
