@@ -438,6 +438,7 @@ Partial Public Class Form1
         ComboBox15.Items.Add(DataGridView3.Rows(0).Cells(6).Value)
         ComboBox15.Items.Add(DataGridView3.Rows(0).Cells(7).Value)
 
+        TextBox7.Text = 1
         Timer6.Enabled = True
         Button3.Focus()
         Button125.BackColor = Color.White
