@@ -37,14 +37,15 @@ Public Module Programma
         If fout IsNot Nothing Then fout.Throw()
     End Sub
 
-    ''' <summary>Maakt een werkmap met de gegevensbestanden, maakt Form1 daarin en toont het.</summary>
-    Public Function Start() As Form1
+    ''' <summary>Maakt een werkmap met de gegevensbestanden (voorbereiden mag ze daar wijzigen), maakt Form1 daarin en toont het.</summary>
+    Public Function Start(Optional voorbereiden As Action = Nothing) As Form1
         Dim map = Path.Combine(Path.GetTempPath(), "belrevel-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(map)
         For Each bestand In Directory.GetFiles(AppDomain.CurrentDomain.BaseDirectory)
             If bestand.EndsWith(".txt") OrElse bestand.EndsWith(".wav") Then File.Copy(bestand, Path.Combine(map, Path.GetFileName(bestand)))
         Next
         Directory.SetCurrentDirectory(map)
+        If voorbereiden IsNot Nothing Then voorbereiden()
         Dim venster As New Form1()
         venster.Show()
         Wacht(500)
