@@ -39,6 +39,8 @@ Public Module Programma
 
     ''' <summary>Maakt een werkmap met de gegevensbestanden (voorbereiden mag ze daar wijzigen), maakt Form1 daarin en toont het.</summary>
     Public Function Start(Optional voorbereiden As Action = Nothing) As Form1
+        ' Een venster dat een mislukte test open liet, sluiten: het houdt anders de poort en zijn leesdraad.
+        For Each oud In Application.OpenForms.OfType(Of Form1)().ToList() : oud.Close() : Next
         Dim map = Path.Combine(Path.GetTempPath(), "belrevel-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(map)
         For Each bestand In Directory.GetFiles(AppDomain.CurrentDomain.BaseDirectory)
