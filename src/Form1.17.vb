@@ -611,7 +611,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub PictureBox124_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox124.Click
-        MessageBox.Show("Instellingen pendelautomaat:" & vbCrLf & vbCrLf & "❶ Per blok wordt een snelheid (1 t/m 126) of een tijd in seconden (5 t/m 999) ingesteld." & vbCrLf & "❷ Sein 1 en 2 worden gezet bij vertrek, sein 3 en 4 bij het keren. Sein 3 gebruikt het decodernummer van sein 1, sein 4 dat van sein 2." & vbCrLf & "❸ Relais 1 (uitgang 44) en relais 2 (uitgang 45) schakelen bij vertrek en bij het keren zoals aangevinkt." & vbCrLf & "❹ De knop '1 Spoor' / '2 Sporen' kiest de baan; zie Hulp > Aansluiten pendelautomaat." & vbCrLf & vbCrLf & "Een gele opslaan knop betekent dat de wijzigingen nog niet zijn opgeslagen.", "BelreVel")
+        MessageBox.Show("Instellingen pendelautomaat:" & vbCrLf & vbCrLf & "❶ Blok 1: de wachttijd in seconden voor vertrek." & vbCrLf & "❷ Blok 2-3, 6, 7 en 10: de snelheden (1 t/m 126) voor optrekken, rijden, remmen en aankomst; blok 4, 5, 9 en 11: hoeveel seconden elke snelheid duurt." & vbCrLf & "❸ Daarna stopt en keert de loc en worden de seinen en relais van de volgende rit gezet: sein 1 en 2 voor de heenweg, sein 3 en 4 voor de terugweg." & vbCrLf & "❹ Sein 3 gebruikt het decodernummer van sein 1, sein 4 dat van sein 2. Relais 1 is uitgang 44 en relais 2 uitgang 45 van de centrale." & vbCrLf & vbCrLf & "Een gele opslaan knop betekent dat de wijzigingen nog niet zijn opgeslagen.", "BelreVel")
     End Sub
 
     ''' <summary>
