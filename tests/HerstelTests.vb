@@ -1,0 +1,50 @@
+Imports System.Reflection
+
+''' <summary>Issue 11: drie slordigheden die een verkeerde uitkomst gaven.</summary>
+Public Class HerstelTests
+    Private Shared Sub Schuif(balk As TrackBar, waarde As Integer)
+        balk.Value = waarde
+        GetType(TrackBar).GetMethod("OnScroll", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(balk, {EventArgs.Empty})
+    End Sub
+
+    <Fact>
+    Public Sub Controller2KeertMetSnelheid0EnBlijftKiesbaarNaEindeDubbeltractie()
+        Using centrale As New Centrale()
+            OpUi(Sub()
+                     Dim venster = Programma.Start()
+                     Schuif(venster.TrackBar2, 40)
+                     venster.NumericUpDown23.Value = 2
+                     venster.Button92.PerformClick()
+                     Assert.Equal("<t 1 2 0 0>", centrale.Ontvangen().Last())
+
+                     Schuif(venster.TrackBar2, 0)
+                     venster.Button81.PerformClick()
+                     Assert.Equal(Color.LimeGreen, venster.Button81.BackColor)
+                     venster.NumericUpDown2.Value = 5
+                     venster.Button129.PerformClick()
+                     Dim klik = GetType(Control).GetMethod("OnMouseClick", BindingFlags.Instance Or BindingFlags.NonPublic)
+                     klik.Invoke(venster, {New MouseEventArgs(MouseButtons.Right, 1, 0, 0, 0)})
+                     klik.Invoke(venster, {New MouseEventArgs(MouseButtons.Right, 1, 0, 0, 0)})
+                     Assert.True(venster.PictureBox89.Visible And Not venster.PictureBox92.Visible)
+                     venster.Close()
+                 End Sub)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PendelStartZetDeRelaisVanWerkPost()
+        Using centrale As New Centrale()
+            OpUi(Sub()
+                     Dim venster = Programma.Start()
+                     venster.PendelAutomaatToolStripMenuItem.PerformClick()
+                     venster.CheckBox14.Checked = True
+                     venster.Button134.PerformClick()
+                     venster.WerkPostToolStripMenuItem.PerformClick()
+                     Assert.Equal(Color.Lime, venster.Button146.BackColor)
+                     venster.Button146.PerformClick()
+                     Assert.Equal("<Z 0 44 0>", centrale.Ontvangen().Last())
+                     venster.Close()
+                 End Sub)
+        End Using
+    End Sub
+End Class
