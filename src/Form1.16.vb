@@ -151,7 +151,7 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Bij het opstarten: verbinden met het eerste apparaat met "CH340" in de naam, als dat er is.
+    ''' At start: connects to the first device whose name holds "CH340", if there is one.
     ''' </summary>
     Private Sub VerbindAutomatisch()
         Button6_Click(Nothing, Nothing)
@@ -167,12 +167,10 @@ Partial Public Class Form1
         VerbindCentrale(myUsbSerialDevices(ComboBox1.SelectedIndex).ComPort)
     End Sub
 
-    Dim LeesDraad As Threading.Thread
-
     ''' <summary>
-    ''' Opent SerialPort1 op de poort, verbergt Label3 (verbonden) en vraagt de status van de centrale
-    ''' (&lt;s&gt;, antwoord &lt;i software serienummer&gt;). Daarna leest LeesCentrale de antwoorden.
-    ''' Een eerdere verbinding wordt eerst gesloten.
+    ''' Opens SerialPort1 on the port, hides Label3 (connected) and asks the centrale for its status
+    ''' (&lt;s&gt;, answer &lt;i software serialnumber&gt;). Then LeesCentrale reads the replies. An earlier
+    ''' connection is closed first.
     ''' </summary>
     Private Sub VerbindCentrale(ByVal Poort As String)
         _continue = False : LeesDraad?.Join() : SerialPort1.Close()
@@ -192,8 +190,8 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Leesdraad: leest de antwoorden van de centrale één voor één tot "&gt;" zolang _continue waar is
-    ''' (Mono kent geen DataReceived) en geeft ze via settextcallback aan de UI-draad.
+    ''' Reader thread: reads the centrale's replies one at a time up to "&gt;" while _continue is True
+    ''' (Mono raises no DataReceived) and hands each to the UI thread through settextcallback.
     ''' </summary>
     Private Sub LeesCentrale()
         While _continue
@@ -206,9 +204,9 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Een antwoord van de centrale, op de UI-draad: in RichTextBox2 tonen en verwerken.
-    ''' &lt;r cv waarde&gt;: CV gelezen of geschreven, -1 is mislukt (geen decoder); EenCVlezen zegt waar
-    ''' de waarde heen gaat (0 blok lezen, 1 een CV lezen, 3 schrijven). &lt;n 0&gt;: de netvoeding is weg.
+    ''' A reply of the centrale, on the UI thread: shown in RichTextBox2 and acted on.
+    ''' &lt;r cv value&gt;: a CV read or written, -1 failed (no decoder); EenCVlezen says where the value
+    ''' goes (0 block read, 1 single read, 3 writing). &lt;n 0&gt;: the power supply is lost.
     ''' </summary>
     Private Sub AntwoordCentrale(ByVal [text] As String)
         RichTextBox2.AppendText([text] & vbLf)

@@ -719,10 +719,11 @@ Partial Public Class Form1
     ''' or For Each on it before then throws NullReferenceException.
     ''' </summary>
     Dim myUsbSerialDevices As List(Of UsbSerialDevices)
+    Dim LeesDraad As Threading.Thread
     ''' <summary>
-    ''' Opstarten: het locgeheugen DataGridView5 (rij = adres 0..10000, kolom 0 snelheid, 1 richting, 2..30 F0..F28),
-    ''' de laders Timer12 (instellingen) en Timer15 (rijwegen), Timer10 en Timer4, de locs, aspecten en
-    ''' pendelinstellingen, en de keuzelijsten van de seindecoders en de rijwegen.
+    ''' Start-up: the loco memory DataGridView5 (row = address 0..10000, column 0 speed, 1 direction,
+    ''' 2..30 F0..F28), the loaders Timer12 (settings) and Timer15 (routes), Timer10 and Timer4, the
+    ''' locs, aspects and shuttle settings, and the lists of the signal decoders and the routes.
     ''' </summary>
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim LocGeheugen As New DataTable
@@ -740,13 +741,13 @@ Partial Public Class Form1
         BestandInlezen(DataGridView1, "tractiematerieel.txt", 4)
         BestandInlezen(DataGridView3, "aspecten.txt", 12)
         BestandInlezen(DataGridView6, "pendel.txt", 30)
-        ' NS663: de index is de waarde die Button38 in CV3, CV4 en CV5 schrijft.
+        ' NS663: the index is the value Button38 writes into CV3, CV4 and CV5.
         ComboBox2.Items.AddRange({"Waarde 0 (standaard)", "Waarde 1"})
         ComboBox3.Items.AddRange({"Waarde 0 (standaard)", "Waarde 1"})
         ComboBox4.Items.AddRange({"Vertreksein apart (V-Sein)", "Groen-/Geel-knipper (standaard)"})
-        ' NS678/NS680: index 0 schrijft CV8 = 33, index 1 CV8 = 8.
+        ' NS678/NS680: index 0 writes CV8 = 33, index 1 CV8 = 8.
         ComboBox5.Items.AddRange({"Vertreksein apart (V-Sein)", "Groen-/Geel-knipper (standaard)"})
-        ' De seinaspecten die een rijweg kiest, zoals Rijwegen beheren ze vult.
+        ' The signal aspects a route picks, filled as Rijwegen beheren fills them.
         For Each Aspecten In {ComboBox8, ComboBox9, ComboBox10, ComboBox11, ComboBox12, ComboBox13, ComboBox14, ComboBox15}
             For Kolom = 0 To 7
                 Aspecten.Items.Add(DataGridView3.Rows(0).Cells(Kolom).Value)

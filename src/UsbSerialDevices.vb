@@ -1,9 +1,9 @@
 Imports Microsoft.Win32
 
 ''' <summary>
-''' Een USB-serieel apparaat zoals Windows het in het register vastlegt:
-''' HKLM\SYSTEM\CurrentControlSet\Enum\USB\&lt;apparaat&gt;\&lt;exemplaar&gt; met FriendlyName
-''' (bv. "USB-SERIAL CH340 (COM3)") en Device Parameters\PortName (bv. "COM3").
+''' A USB serial device as Windows records it in the registry:
+''' HKLM\SYSTEM\CurrentControlSet\Enum\USB\&lt;device&gt;\&lt;instance&gt; with FriendlyName
+''' (e.g. "USB-SERIAL CH340 (COM3)") and Device Parameters\PortName (e.g. "COM3").
 ''' </summary>
 Public Class UsbSerialDevices
     Public ComPort As String

@@ -12,7 +12,7 @@
 ''' </summary>
 Module Centrale
     ReadOnly Instellingen As New Dictionary(Of String, String) From {{"software", "1.0"}, {"serienummer", "1001"}, {"decoder", "ja"}}
-    ReadOnly CVs As New Dictionary(Of Integer, Integer) From {{1, 3}}
+    ReadOnly CVs As New Dictionary(Of Integer, Integer) From {{1, 3}, {2, 3}, {3, 4}, {4, 3}, {5, 255}}   ' a new loc decoder
     ReadOnly Locs As New Dictionary(Of Integer, Integer())   ' adres → snelheid, richting, F0..F28
     ReadOnly Accessoires As New Dictionary(Of Integer, Integer)
     ReadOnly Uitgangen As New Dictionary(Of Integer, Integer)
