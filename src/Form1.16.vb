@@ -262,6 +262,7 @@ Partial Public Class Form1
         ' After these closes, End stops the process at once. Form1's own closing events do not
         ' run, and the serial port is not closed explicitly.
         Form8.Close()
+        _continue = False : LeesDraad?.Join()
 
         End       'Programma afsluiten
 
