@@ -8,6 +8,24 @@ Public Class TaakTests
     End Sub
 
     <Fact>
+    Public Sub DubbeltractieGeeftSnelheidEnRichtingVanController1AanDeTweedeLoc()
+        Using centrale As New Centrale()
+            OpUi(Sub()
+                     Dim venster = Programma.Start()
+                     venster.NumericUpDown23.Value = 4
+                     venster.Button81.PerformClick()
+                     Schuif(venster.TrackBar2, 10)
+                     Wacht(700)
+                     Assert.Equal({"<t 1 4 10 0>", "<t 1 3 10 0>"}, centrale.Ontvangen().AsEnumerable().Reverse().Take(2))
+                     venster.Button28.PerformClick()
+                     Wacht(700)
+                     Assert.Equal({"<t 1 4 0 1>", "<t 1 3 0 1>"}, centrale.Ontvangen().AsEnumerable().Reverse().Take(2))
+                     venster.Close()
+                 End Sub)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Controller1BewaartFunctiesPerAdresEnStopZetDeSnelhedenOp0()
         Using centrale As New Centrale()
             OpUi(Sub()
