@@ -291,8 +291,8 @@ Partial Class Form1
         ''Button5
         ''
         Button5.BackColor = System.Drawing.Color.LightSteelBlue
-        resources.ApplyResources(Button5, "Button5")
         Button5.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
+        resources.ApplyResources(Button5, "Button5")
         Button5.Name = "Button5"
         Button5.UseVisualStyleBackColor = False
         ''
