@@ -517,12 +517,11 @@ Partial Public Class Form1
             End If
 
             ' Copies controller 1's speed onto controller 2's display on every tick. Setting the
-            ' value in code raises no Scroll, so a changed speed is sent here for controller 2's loc.
+            ' value in code raises no Scroll, so a changed speed is sent here through TrackBar13_Scroll.
             If DubbelTractie = 1 Then
                 If TrackBar13.Value <> TrackBar2.Value Then
                     TrackBar13.Value = TrackBar2.Value
-                    DataGridView5.Rows(NumericUpDown23.Value).Cells(0).Value = TrackBar13.Value
-                    SerialPort1.Write("<t 1 " & NumericUpDown23.Value & " " & TrackBar13.Value & " " & Dir2 & ">")
+                    TrackBar13_Scroll(Nothing, Nothing)
                 End If
                 TextBox4.Text = TextBox12.Text
             End If
