@@ -3,7 +3,8 @@
 ''' line. socat gives a pty whose other end is this program's stdin/stdout. It speaks the text
 ''' protocol BelreVel writes, keeps the station's state, logs each command with its effect to
 ''' &lt;logmap&gt;/centrale.log, and announces itself as a plugged-in CH340 in the registry the
-''' Windows way (removed again when it stops: end of input or Ctrl-C/SIGINT).
+''' Windows way, under Enum\USB with its port in SERIALCOMM (removed again when it stops: end of
+''' input or Ctrl-C/SIGINT).
 ''' Start: Centrale.exe &lt;poort&gt; &lt;logmap&gt; [software=1.0] [serienummer=1001] [decoder=geen] [cvN=W]…
 ''' Answers, one line each: &lt;i software serienummer&gt; to &lt;s&gt;; &lt;r cv waarde&gt; to &lt;R&gt; (CV1, the
 ''' loc address), &lt;R cv&gt;, &lt;W waarde&gt; (CV1) and &lt;W cv waarde&gt;, -1 when no decoder is on the
@@ -21,6 +22,8 @@ Module Centrale
     Dim Logboek As StreamWriter
     Dim Uit As Stream
     Dim Sleutel As String
+    Const SerialComm = "HARDWARE\DEVICEMAP\SERIALCOMM"
+    ReadOnly Apparaatnaam As String = "\Device\CH340_" & Process.GetCurrentProcess().Id
 
     Sub Main(args As String())
         Dim Poort = args(0), Map = args(1)
@@ -35,6 +38,10 @@ Module Centrale
             Apparaat.SetValue("FriendlyName", "USB-SERIAL CH340 (" & Poort & ")")
             Parameters.SetValue("PortName", Poort)
             Apparaat.Flush() : Parameters.Flush()
+        End Using
+        Using Poorten = Registry.LocalMachine.CreateSubKey(SerialComm)
+            Poorten.SetValue(Apparaatnaam, Poort)
+            Poorten.Flush()
         End Using
         AddHandler Console.CancelKeyPress, Sub() Stoppen()
         Dim Netvoeding As New Thread(Sub() BewaakNetvoeding(Path.Combine(Map, "netvoeding-uit"))) With {.IsBackground = True}
@@ -135,6 +142,10 @@ Module Centrale
 
     Sub Stoppen()
         Registry.LocalMachine.DeleteSubKeyTree(Sleutel, False)
+        Using Poorten = Registry.LocalMachine.OpenSubKey(SerialComm, True)
+            Poorten.DeleteValue(Apparaatnaam, False)
+            Poorten.Flush()
+        End Using
         Schrijf("gestopt")
     End Sub
 End Module

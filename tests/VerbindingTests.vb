@@ -1,4 +1,5 @@
 Imports System.Reflection
+Imports Microsoft.Win32
 
 ''' <summary>Verbinden met de centrale (de stand-in): vanzelf bij het opstarten en met de knoppen op Panel1.</summary>
 Public Class VerbindingTests
@@ -48,5 +49,26 @@ Public Class VerbindingTests
                      Assert.Equal({"<s>"}, centrale.Ontvangen())
                  End Using
              End Sub)
+    End Sub
+    <Fact>
+    Public Sub StartOnverbondenAlsDeCH340UitgeplugdIs()
+        ' Windows houdt een eerder geziene CH340 in Enum\USB; aanwezig is hij pas met zijn poort in SERIALCOMM.
+        Dim sleutel = "SYSTEM\CurrentControlSet\Enum\USB\VID_1A86&PID_7523\uitgeplugd"
+        Using apparaat = Registry.LocalMachine.CreateSubKey(sleutel), parameters = apparaat.CreateSubKey("Device Parameters")
+            apparaat.SetValue("FriendlyName", "USB-SERIAL CH340 (COM3)")
+            parameters.SetValue("PortName", "/dev/ttyCH340-uitgeplugd")
+            apparaat.Flush() : parameters.Flush()
+        End Using
+        Try
+            OpUi(Sub()
+                     Dim venster = Programma.Start()
+                     Assert.True(venster.Label3.Visible)
+                     venster.Button6.PerformClick()
+                     Assert.Empty(venster.ComboBox1.Items)
+                     venster.Close()
+                 End Sub)
+        Finally
+            Registry.LocalMachine.DeleteSubKeyTree(sleutel)
+        End Try
     End Sub
 End Class
