@@ -292,6 +292,8 @@ Partial Public Class Form1
         Button43.Enabled = True
         Button44.Enabled = True
         Button11.Enabled = True
+        Button1.Enabled = True
+        Button2.Enabled = True
         Timer7.Enabled = False
         ProgressBar3.Value = 100
 
@@ -651,9 +653,9 @@ Partial Public Class Form1
         kolNummer = 1
         DataGridView1.Rows(rijNummer).Cells(kolNummer).Value = TextBox5.Text
 
-        ' DeleteFile throws if the file is missing. After deleting, the file is recreated empty,
-        ' so the append below writes the full grid into an empty file.
-        My.Computer.FileSystem.DeleteFile("tractiematerieel.txt")
+        ' An existing file is deleted and recreated empty, so the append below writes the full grid
+        ' into an empty file.
+        If My.Computer.FileSystem.FileExists("tractiematerieel.txt") Then My.Computer.FileSystem.DeleteFile("tractiematerieel.txt")
         Dim writer As System.IO.TextWriter 'define a writer to write to the file
         writer = My.Computer.FileSystem.OpenTextFileWriter("tractiematerieel.txt", True) 'recreate the file
         writer.Close() 'now close it

@@ -29,9 +29,9 @@ Partial Public Class Form1
         kolom = 1
         DataGridView1.Rows(rij2).Cells(kolom).Value = "3"
         TextBox5.Text = "3"
-        ' The file must already exist here. Deleting it and then reopening it means the loop below
-        ' rebuilds it from scratch instead of appending to old lines.
-        Call My.Computer.FileSystem.DeleteFile("tractiematerieel.txt")
+        ' Deleting the file, when it exists, and then reopening it means the loop below rebuilds it
+        ' from scratch instead of appending to old lines.
+        If My.Computer.FileSystem.FileExists("tractiematerieel.txt") Then Call My.Computer.FileSystem.DeleteFile("tractiematerieel.txt")
         writerTempSnelheidAlles = My.Computer.FileSystem.OpenTextFileWriter("tractiematerieel.txt", True)
         writerTempSnelheidAlles.Close()
         writerTempSnelheid = New StreamWriter("tractiematerieel.txt", True)
@@ -298,6 +298,8 @@ Partial Public Class Form1
         Button43.Enabled = True
         Button44.Enabled = True
         Button11.Enabled = True
+        Button1.Enabled = True
+        Button2.Enabled = True
         Timer7.Enabled = False
         ProgressBar3.Value = 100
         NumericUpDown16.BackColor = Color.White

@@ -3,11 +3,14 @@ Partial Public Class Form1
 
 
     ''' <summary>
-    ''' One-shot loader: copies the row after the one in TextBox7 into the turnout fields, then
-    ''' turns its own timer off. Cell order is fixed: cell 0, then 12 pairs of address (odd cells)
+    ''' One-shot loader: turns its own timer off, then copies the row after the one in TextBox7
+    ''' into the turnout fields. Cell order is fixed: cell 0, then 12 pairs of address (odd cells)
     ''' and position (even cells), then 8 pairs of text and 1-based choice, then 3 flags.
     ''' </summary>
     Private Sub Timer6_Tick(sender As System.Object, e As System.EventArgs) Handles Timer6.Tick
+        ' Disabled first, so the tick runs the load once per enable, also when a cell below throws
+        ' or a field's message box is open.
+        Timer6.Enabled = False
         ' The text is converted to a number before adding, so "4" reads row 5. Non-numeric text,
         ' or a result past the last row, throws here before any field is filled.
         TextBox13.Text = DataGridView2.Rows(TextBox7.Text + 1).Cells(0).Value
@@ -79,8 +82,6 @@ Partial Public Class Form1
         ' which colours the save button khaki. Resetting to white last makes a fresh load read as
         ' unsaved-free.
         Button125.BackColor = Color.White
-        ' Disabled last, so the tick runs the load once per enable.
-        Timer6.Enabled = False
     End Sub
 
 #Region "WisselWerkend"

@@ -276,8 +276,8 @@ Partial Public Class Form1
             Kolom = 43
             DataGridView2.Rows(Rijweg).Cells(Kolom).Value = RelaisAct
 
-        ' rijwegen.txt must already exist, because DeleteFile throws if it is missing.
-        My.Computer.FileSystem.DeleteFile("rijwegen.txt")
+        ' An existing rijwegen.txt is deleted; a missing one is simply created below.
+        If My.Computer.FileSystem.FileExists("rijwegen.txt") Then My.Computer.FileSystem.DeleteFile("rijwegen.txt")
         Dim NewConfig5 = My.Computer.FileSystem.OpenTextFileWriter("rijwegen.txt", True)
         NewConfig5.Close()
         ' The file was just recreated empty, so this appending writer effectively rewrites the

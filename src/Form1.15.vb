@@ -15,10 +15,9 @@ Partial Public Class Form1
         DataGridView3.Rows(0).Cells(6).Value = TextBox58.Text
         DataGridView3.Rows(0).Cells(7).Value = TextBox59.Text
 
-        ' DeleteFile throws if aspecten.txt does not exist, so the file must be present before the
-        ' first save. The empty writer that follows recreates it before the appending writer opens
-        ' it.
-        My.Computer.FileSystem.DeleteFile("aspecten.txt")
+        ' An existing aspecten.txt is deleted. The empty writer that follows recreates it before the
+        ' appending writer opens it.
+        If My.Computer.FileSystem.FileExists("aspecten.txt") Then My.Computer.FileSystem.DeleteFile("aspecten.txt")
         Dim newfile As StreamWriter = My.Computer.FileSystem.OpenTextFileWriter("aspecten.txt", True)
         newfile.Close()
         Dim file As New System.IO.StreamWriter("aspecten.txt", True)
@@ -76,7 +75,7 @@ Partial Public Class Form1
 
         DataGridView4.Rows(0).Cells(0).Value = Help
 
-        My.Computer.FileSystem.DeleteFile("instellingen.txt")
+        If My.Computer.FileSystem.FileExists("instellingen.txt") Then My.Computer.FileSystem.DeleteFile("instellingen.txt")
         Dim newfile As StreamWriter = My.Computer.FileSystem.OpenTextFileWriter("instellingen.txt", True)
         newfile.Close()
         Dim file As New System.IO.StreamWriter("instellingen.txt", True)
@@ -118,7 +117,7 @@ Partial Public Class Form1
 
         DataGridView4.Rows(0).Cells(0).Value = Help
 
-        My.Computer.FileSystem.DeleteFile("instellingen.txt")
+        If My.Computer.FileSystem.FileExists("instellingen.txt") Then My.Computer.FileSystem.DeleteFile("instellingen.txt")
         Dim newfile As StreamWriter = My.Computer.FileSystem.OpenTextFileWriter("instellingen.txt", True)
         newfile.Close()
         Dim file As New System.IO.StreamWriter("instellingen.txt", True)
@@ -135,11 +134,14 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Runs once: the timer switches itself off at the end. instellingen.txt must hold at least
+    ''' Runs once: the timer switches itself off first. instellingen.txt must hold at least
     ''' four lines. Row 0 is the help flag, row 1 is ATB Vrij, row 2 is the protocol and row 3 is
     ''' the large view setting.
     ''' </summary>
     Private Sub Timer12_Tick(sender As Object, e As EventArgs) Handles Timer12.Tick
+        ' Disabling first keeps the file from being reread and the controls from being reset on
+        ' every tick, also when a cell below throws.
+        Timer12.Enabled = False
         DataGridView4.ColumnCount = 12
         DataGridView4.RowCount = 2
 
@@ -253,10 +255,6 @@ Partial Public Class Form1
             AanToolStripMenuItem.Text = "Aan"
             UitToolStripMenuItem.Text = "Uit ●"
         End If
-
-        ' Disabling here keeps the file from being reread and the controls from being reset on
-        ' every tick.
-        Timer12.Enabled = False
     End Sub
 
     ''' <summary>
@@ -411,6 +409,8 @@ Partial Public Class Form1
         Button43.Enabled = True
         Button44.Enabled = True
         Button11.Enabled = True
+        Button1.Enabled = True
+        Button2.Enabled = True
         'P
         Timer7.Enabled = False
         ProgressBar3.Value = 100
@@ -726,7 +726,7 @@ Partial Public Class Form1
         ' Row 1, cell 0 holds the ATB Vrij setting that Timer12 reads back at startup.
         DataGridView4.Rows(1).Cells(0).Value = ATBVrij
 
-        My.Computer.FileSystem.DeleteFile("instellingen.txt")
+        If My.Computer.FileSystem.FileExists("instellingen.txt") Then My.Computer.FileSystem.DeleteFile("instellingen.txt")
         Dim newfile As StreamWriter = My.Computer.FileSystem.OpenTextFileWriter("instellingen.txt", True)
         newfile.Close()
         Dim file As New System.IO.StreamWriter("instellingen.txt", True)

@@ -38,14 +38,13 @@ Partial Public Class Form1
         DataGridView4.Rows(2).Cells(0).Value = Protocol
 
         ' Schrijf instelling protocol naar bestand:
-        My.Computer.FileSystem.DeleteFile("instellingen.txt")
+        If My.Computer.FileSystem.FileExists("instellingen.txt") Then My.Computer.FileSystem.DeleteFile("instellingen.txt")
 
         Dim schrijfbestand As IO.StreamWriter
 
         Dim file As System.IO.StreamWriter
         ' Opening in append mode and closing at once recreates an empty file after the delete. The
-        ' delete above throws if instellingen.txt does not exist yet. The relative name resolves
-        ' against the current working directory.
+        ' relative name resolves against the current working directory.
         file = My.Computer.FileSystem.OpenTextFileWriter("instellingen.txt", True)
         file.Close()
 
@@ -94,7 +93,7 @@ Partial Public Class Form1
         DataGridView4.Rows(2).Cells(0).Value = Protocol
 
         ' Schrijf instelling protocol naar bestand:
-        My.Computer.FileSystem.DeleteFile("instellingen.txt")
+        If My.Computer.FileSystem.FileExists("instellingen.txt") Then My.Computer.FileSystem.DeleteFile("instellingen.txt")
 
         Dim schrijfbestand As IO.StreamWriter
 

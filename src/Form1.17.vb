@@ -48,9 +48,9 @@ Partial Public Class Form1
         ' and saved.
         DataGridView4.Rows(3).Cells(0).Value = GrootWeergave
 
-        ' DeleteFile throws FileNotFoundException when the file is absent. The path is relative,
-        ' so the file must already exist in the current working directory.
-        My.Computer.FileSystem.DeleteFile("instellingen.txt")
+        ' DeleteFile runs only when the file exists. The path is relative to the current working
+        ' directory.
+        If My.Computer.FileSystem.FileExists("instellingen.txt") Then My.Computer.FileSystem.DeleteFile("instellingen.txt")
         Dim backupLogFile3 As StreamWriter
         Dim backupLogFile2 As StreamWriter
         ' Opening in append mode and closing at once leaves an empty file, so the next writer
@@ -83,8 +83,8 @@ Partial Public Class Form1
         GrootWeergave = 0
         DataGridView4.Rows(3).Cells(0).Value = GrootWeergave
 
-        ' Same rule as in the Aan handler: instellingen.txt must exist here or DeleteFile throws.
-        My.Computer.FileSystem.DeleteFile("instellingen.txt")
+        ' Same rule as in the Aan handler: an existing instellingen.txt is deleted first.
+        If My.Computer.FileSystem.FileExists("instellingen.txt") Then My.Computer.FileSystem.DeleteFile("instellingen.txt")
         Dim backupLogFile3 As StreamWriter
         Dim backupLogFile2 As StreamWriter
         backupLogFile2 = My.Computer.FileSystem.OpenTextFileWriter("instellingen.txt", True)
@@ -300,6 +300,8 @@ Partial Public Class Form1
         Button43.Enabled = True
         Button44.Enabled = True
         Button11.Enabled = True
+        Button1.Enabled = True
+        Button2.Enabled = True
         Timer7.Enabled = False
         ProgressBar3.Value = 100
         NumericUpDown16.BackColor = Color.White

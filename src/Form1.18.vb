@@ -47,10 +47,9 @@ Partial Public Class Form1
         DataGridView6.Rows(0).Cells(22).Value = SeinPendel4
         DataGridView6.Rows(0).Cells(23).Value = CheckBox17.Checked
         DataGridView6.Rows(0).Cells(24).Value = Button135.Text
-        ' pendel.txt must already exist in the current working directory, because DeleteFile fails
-        ' on a missing file. The empty append-writer that follows recreates it before the real
-        ' write.
-        My.Computer.FileSystem.DeleteFile("pendel.txt")
+        ' An existing pendel.txt in the current working directory is deleted. The empty
+        ' append-writer that follows recreates it before the real write.
+        If My.Computer.FileSystem.FileExists("pendel.txt") Then My.Computer.FileSystem.DeleteFile("pendel.txt")
         Dim objWRITER As IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter("pendel.txt", True)
         objWRITER.Close()
         objWRITER = New System.IO.StreamWriter("pendel.txt", True)
@@ -84,7 +83,7 @@ Partial Public Class Form1
     End Sub
     Private Sub TextBox41_TextChanged(sender As Object, e As EventArgs) Handles TextBox41.TextChanged
         Button140.BackColor = Color.Khaki
-        ' An empty or non-numeric entry, such as a cleared box, shows the message and resets to 0.
+        ' An empty or non-numeric entry, such as a cleared box, shows the message and resets to 1.
         ' Any assignment to Text here raises this handler again with the corrected value.
         If IsNumeric(TextBox41.Text) Then
             ' Text is converted to a number for this comparison. A value above 511 is replaced,
@@ -92,12 +91,12 @@ Partial Public Class Form1
             If TextBox41.Text > 511 Then
                 TextBox41.Text = 511
             End If
-            If TextBox41.Text < 0 Then
-                TextBox41.Text = 0
+            If TextBox41.Text < 1 Then
+                TextBox41.Text = 1
             End If
         Else
-            MessageBox.Show("Vul alleen getal in 0 t/m 511", "BelreVel")
-            TextBox41.Text = 0
+            MessageBox.Show("Vul alleen getal in 1 t/m 511", "BelreVel")
+            TextBox41.Text = 1
         End If
         ' TextBox41 and TextBox44 hold one shared decoder number for signals 1 and 3. Writing the
         ' mirror box runs its handler, which recomputes signal 3 from the same number.
@@ -143,12 +142,12 @@ Partial Public Class Form1
             If TextBox44.Text > 511 Then
                 TextBox44.Text = 511
             End If
-            If TextBox44.Text < 0 Then
-                TextBox44.Text = 0
+            If TextBox44.Text < 1 Then
+                TextBox44.Text = 1
             End If
         Else
-            MessageBox.Show("Vul alleen getal in 0 t/m 511", "BelreVel")
-            TextBox44.Text = 0
+            MessageBox.Show("Vul alleen getal in 1 t/m 511", "BelreVel")
+            TextBox44.Text = 1
         End If
         ' This mirrors back into TextBox41, so signals 1 and 3 always share a decoder number. Keep
         ' the two handlers symmetric.
@@ -189,12 +188,12 @@ Partial Public Class Form1
             If TextBox42.Text > 511 Then
                 TextBox42.Text = 511
             End If
-            If TextBox42.Text < 0 Then
-                TextBox42.Text = 0
+            If TextBox42.Text < 1 Then
+                TextBox42.Text = 1
             End If
         Else
-            MessageBox.Show("Vul alleen getal in 0 t/m 511", "BelreVel")
-            TextBox42.Text = 0
+            MessageBox.Show("Vul alleen getal in 1 t/m 511", "BelreVel")
+            TextBox42.Text = 1
         End If
         ' TextBox42 and TextBox43 hold one shared decoder number for signals 2 and 4. Writing the
         ' mirror box runs its handler, which recomputes signal 4.
@@ -235,12 +234,12 @@ Partial Public Class Form1
             If TextBox43.Text > 511 Then
                 TextBox43.Text = 511
             End If
-            If TextBox43.Text < 0 Then
-                TextBox43.Text = 0
+            If TextBox43.Text < 1 Then
+                TextBox43.Text = 1
             End If
         Else
-            MessageBox.Show("Vul alleen getal in 0 t/m 511", "BelreVel")
-            TextBox43.Text = 0
+            MessageBox.Show("Vul alleen getal in 1 t/m 511", "BelreVel")
+            TextBox43.Text = 1
         End If
         ' This mirrors back into TextBox42, so signals 2 and 4 always share a decoder number.
         TextBox42.Text = TextBox43.Text

@@ -141,6 +141,8 @@ Partial Public Class Form1
             Button43.Enabled = True
             Button44.Enabled = True
             Button11.Enabled = True
+            Button1.Enabled = True
+            Button2.Enabled = True
             Timer7.Enabled = False
             ProgressBar3.Value = 100
 

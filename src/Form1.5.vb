@@ -412,10 +412,32 @@ Partial Public Class Form1
             Button37.BackColor = Color.LightSteelBlue
         End If
 
+        ' F8 to F28 are all read for the new address, so NumericUpDown1_ValueChanged shows and
+        ' Button33 toggles the state of this address whichever function is picked later.
+        C1F8 = DataGridView5.Rows(NumericUpDown2.Value).Cells(10).Value
+        C1F9 = DataGridView5.Rows(NumericUpDown2.Value).Cells(11).Value
+        C1F10 = DataGridView5.Rows(NumericUpDown2.Value).Cells(12).Value
+        C1F11 = DataGridView5.Rows(NumericUpDown2.Value).Cells(13).Value
+        C1F12 = DataGridView5.Rows(NumericUpDown2.Value).Cells(14).Value
+        C1F13 = DataGridView5.Rows(NumericUpDown2.Value).Cells(15).Value
+        C1F14 = DataGridView5.Rows(NumericUpDown2.Value).Cells(16).Value
+        C1F15 = DataGridView5.Rows(NumericUpDown2.Value).Cells(17).Value
+        C1F16 = DataGridView5.Rows(NumericUpDown2.Value).Cells(18).Value
+        C1F17 = DataGridView5.Rows(NumericUpDown2.Value).Cells(19).Value
+        C1F18 = DataGridView5.Rows(NumericUpDown2.Value).Cells(20).Value
+        C1F19 = DataGridView5.Rows(NumericUpDown2.Value).Cells(21).Value
+        C1F20 = DataGridView5.Rows(NumericUpDown2.Value).Cells(22).Value
+        C1F21 = DataGridView5.Rows(NumericUpDown2.Value).Cells(23).Value
+        C1F22 = DataGridView5.Rows(NumericUpDown2.Value).Cells(24).Value
+        C1F23 = DataGridView5.Rows(NumericUpDown2.Value).Cells(25).Value
+        C1F24 = DataGridView5.Rows(NumericUpDown2.Value).Cells(26).Value
+        C1F25 = DataGridView5.Rows(NumericUpDown2.Value).Cells(27).Value
+        C1F26 = DataGridView5.Rows(NumericUpDown2.Value).Cells(28).Value
+        C1F27 = DataGridView5.Rows(NumericUpDown2.Value).Cells(29).Value
+        C1F28 = DataGridView5.Rows(NumericUpDown2.Value).Cells(30).Value
         ' Button33 is shared by F8 to F28. NumericUpDown1 picks which function it shows, and that
         ' function's state is read from column NumericUpDown1 + 2. For example, 12 reads column 14
-        ' into C1F12. If NumericUpDown1 is outside 8..28, Button33 and those C1F variables are
-        ' left unchanged.
+        ' into C1F12. If NumericUpDown1 is outside 8..28, Button33 is left unchanged.
         If NumericUpDown1.Value = 8 Then
             C1F8 = DataGridView5.Rows(NumericUpDown2.Value).Cells(10).Value
             If C1F8 = 1 Then

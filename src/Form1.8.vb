@@ -130,7 +130,8 @@ Partial Public Class Form1
 
 
         ' Tick 5 sends nothing. It only unlocks the buttons and stops the timer. Button1 and
-        ' Button2 are re-enabled only here, because only the block read disables them.
+        ' Button2 are re-enabled here and where the read is cancelled, because only the block
+        ' read disables them.
         If TimerTeller5 = 5 Then
             NumericUpDown9.BackColor = Color.White
             Button39.Enabled = True
@@ -323,6 +324,8 @@ Partial Public Class Form1
         Button43.Enabled = True
         Button44.Enabled = True
         Button11.Enabled = True
+        Button1.Enabled = True
+        Button2.Enabled = True
         Timer7.Enabled = False 'schrijven 1cv
         ProgressBar3.Value = 100
 
@@ -787,6 +790,8 @@ Partial Public Class Form1
             Button43.Enabled = True
             Button44.Enabled = True
             Button11.Enabled = True
+            Button1.Enabled = True
+            Button2.Enabled = True
             Timer7.Enabled = False 'schrijven 1cv
             ProgressBar3.Value = 100
 

@@ -695,7 +695,7 @@ Partial Public Class Form1
 
 
     'Declarations for serial port object
-    Public Declare Function BlockInput Lib "user32" (ByVal fBlock As Long) As Long
+    Public Declare Function BlockInput Lib "user32" (ByVal fBlock As Boolean) As Boolean
     ''' <summary>
     ''' Shared, so one port object belongs to the class and not to a form instance. It outlives the
     ''' form and every Form1 sees the same one. Connecting points it at SerialPort1 itself, because

@@ -11,6 +11,7 @@ Public Class PendelTests
                      venster.NumericUpDown30.Value = 10 : venster.NumericUpDown32.Value = 40
                      venster.NumericUpDown34.Value = 20 : venster.NumericUpDown26.Value = 5
                      venster.CheckBox15.Checked = True
+                     venster.TextBox41.Text = "0"  ' decoder 0 bestaat niet: het vak zet 1, sein 1 blijft adres 1
                      venster.ComboBox22.SelectedIndex = 3 : venster.ComboBox21.SelectedIndex = 4
                      Dim vooraf = centrale.Ontvangen().Count
                      venster.Button134.PerformClick()

@@ -39,7 +39,9 @@ Public Class TaakTests
                      venster.Button29.PerformClick()
                      venster.NumericUpDown1.Value = 12
                      venster.Button33.PerformClick()
+                     venster.NumericUpDown1.Value = 8
                      adres(5)
+                     venster.NumericUpDown1.Value = 12
                      Assert.Equal({0, Color.LightSteelBlue, Color.LightSteelBlue}, {venster.TrackBar2.Value, venster.Button29.BackColor, venster.Button33.BackColor})
                      adres(3)
                      Assert.Equal({40, Color.RoyalBlue, Color.RoyalBlue}, {venster.TrackBar2.Value, venster.Button29.BackColor, venster.Button33.BackColor})
@@ -113,5 +115,22 @@ Public Class TaakTests
                  Assert.Equal("Testbeeld", File.ReadAllLines("aspecten.txt")(0).Split(";"c)(3))
                  venster.Close()
              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub DCC28EnPendelOpslaanSchrijvenOokEenVerdwenenBestand()
+        Using centrale As New Centrale()
+            OpUi(Sub()
+                     Dim venster = Programma.Start()
+                     File.Delete("instellingen.txt")
+                     venster.DCC28ToolStripMenuItem.PerformClick()
+                     Assert.Equal("28;;;;;;;;;;;", File.ReadAllLines("instellingen.txt")(2))
+                     File.Delete("pendel.txt")
+                     venster.Panel13.Visible = True
+                     venster.Button140.PerformClick()
+                     Assert.EndsWith(";1 Spoor;", File.ReadAllText("pendel.txt").TrimEnd())
+                     venster.Close()
+                 End Sub)
+        End Using
     End Sub
 End Class
