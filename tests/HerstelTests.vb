@@ -2,11 +2,6 @@ Imports System.Reflection
 
 ''' <summary>Issue 11: drie slordigheden die een verkeerde uitkomst gaven.</summary>
 Public Class HerstelTests
-    Private Shared Sub Schuif(balk As TrackBar, waarde As Integer)
-        balk.Value = waarde
-        GetType(TrackBar).GetMethod("OnScroll", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(balk, {EventArgs.Empty})
-    End Sub
-
     <Fact>
     Public Sub Controller2KeertMetSnelheid0EnBlijftKiesbaarNaEindeDubbeltractie()
         Using centrale As New Centrale()

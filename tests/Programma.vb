@@ -1,4 +1,5 @@
 Imports System.Collections.Concurrent
+Imports System.Reflection
 Imports System.Runtime.ExceptionServices
 Imports System.Threading
 
@@ -53,6 +54,12 @@ Public Module Programma
         Wacht(500)
         Return venster
     End Function
+
+    ''' <summary>Zet de schuif op waarde en meldt dat als Scroll, zoals een gebruiker hem verschuift.</summary>
+    Public Sub Schuif(balk As TrackBar, waarde As Integer)
+        balk.Value = waarde
+        GetType(TrackBar).GetMethod("OnScroll", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(balk, {EventArgs.Empty})
+    End Sub
 
     ''' <summary>Laat de berichtenlus (timers, klikken) ms milliseconden lopen.</summary>
     Public Sub Wacht(ms As Integer)

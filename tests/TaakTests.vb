@@ -1,12 +1,5 @@
-Imports System.Reflection
-
 ''' <summary>Taken uit JOBS.md die nog geen test hadden: functies en stop van controller 1, wisseldecoder, opslaan, schrijfreeksen.</summary>
 Public Class TaakTests
-    Private Shared Sub Schuif(balk As TrackBar, waarde As Integer)
-        balk.Value = waarde
-        GetType(TrackBar).GetMethod("OnScroll", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(balk, {EventArgs.Empty})
-    End Sub
-
     <Fact>
     Public Sub DubbeltractieGeeftSnelheidEnRichtingVanController1AanDeTweedeLoc()
         Using centrale As New Centrale()
