@@ -1,6 +1,6 @@
 Imports System.Reflection
 
-''' <summary>Issue 11: drie slordigheden die een verkeerde uitkomst gaven.</summary>
+''' <summary>Controller 2 na de dubbeltractie, en de relais van WerkPost bij de start van de pendel.</summary>
 Public Class HerstelTests
     <Fact>
     Public Sub Controller2KeertMetSnelheid0EnBlijftKiesbaarNaEindeDubbeltractie()

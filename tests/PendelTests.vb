@@ -1,4 +1,4 @@
-''' <summary>Issue 9: de pendelautomaat (Timer19) rijdt de blokken, keert en stopt met Button133.</summary>
+''' <summary>De pendelautomaat (Timer19) rijdt de blokken, keert en stopt met Button133.</summary>
 Public Class PendelTests
     <Fact>
     Public Sub RitRijdtDeBlokkenKeertMetSein3En4EnStoptMetButton133()

@@ -1,4 +1,4 @@
-''' <summary>Taken uit JOBS.md die nog geen test hadden: functies en stop van controller 1, wisseldecoder, opslaan, schrijfreeksen.</summary>
+''' <summary>Functies en stop van controller 1, wisseldecoder, opslaan, schrijfreeksen.</summary>
 Public Class TaakTests
     <Fact>
     Public Sub DubbeltractieGeeftSnelheidEnRichtingVanController1AanDeTweedeLoc()
