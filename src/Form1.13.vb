@@ -653,7 +653,7 @@ Partial Public Class Form1
     ''' Same limit and recomputation for signal 7, using ComboBox14 for the aspect. The name has no
     ''' underscore, but the Handles clause still connects it to TextBox32.
     ''' </summary>
-    Private Sub TextBox32TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox32.TextChanged
+    Private Sub TextBox32_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox32.TextChanged
         Button125.BackColor = Color.Khaki
         If IsNumeric(TextBox32.Text) = True Then
             If CDbl(TextBox32.Text) > 511 Then TextBox32.Text = CStr(511)

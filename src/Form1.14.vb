@@ -7,7 +7,7 @@ Imports System.Management
 Partial Public Class Form1
     Inherits Form
 
-    Private Sub TextBox33TextChanged(sender As System.Object, e As System.EventArgs) Handles TextBox33.TextChanged
+    Private Sub TextBox33_TextChanged(sender As System.Object, e As System.EventArgs) Handles TextBox33.TextChanged
         ' Khaki marks unsaved route changes; Button125_Click sets it back to white after writing
         ' the file.
         Button125.BackColor = Color.Khaki
@@ -309,7 +309,7 @@ Partial Public Class Form1
         "Indien Actief is uitgeschakeld blijven relais 1 / relais 2 ongewijzigd tijdens stellen van betreffende rijweg.", "BelreVel")
     End Sub
 
-    Private Sub Button3_Click_1(sender As Object, e As EventArgs) Handles Button3.Click, Button130.Click
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click, Button130.Click
         ' Starting again while the timer runs does not reset TimerTeller11, so the sequence
         ' continues from its current step.
         Timer11.Enabled = True

@@ -12,7 +12,7 @@ Partial Public Class Form1
     ''' Space and Escape both lead to a stop here. Each path acts only while Label3 is hidden, and
     ''' Escape also depends on whether Button129 is enabled.
     ''' </summary>
-    Private Sub form1_keyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub Form1_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
 
         If e.KeyCode = Keys.Space Then
             Button134.Enabled = True

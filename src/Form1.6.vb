@@ -389,7 +389,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Direction 0 for controller 2. Reversing always leaves the loco stored and shown at speed 0.
     ''' </summary>
-    Private Sub Butto92_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button92.Click
+    Private Sub Button92_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button92.Click
         Button92.BackColor = Color.RoyalBlue
         Button90.BackColor = Color.LightSteelBlue
         Dir2 = 0

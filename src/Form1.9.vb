@@ -55,7 +55,7 @@ Partial Public Class Form1
         SerialPort1.Write("<a " & Label67.Text & " 1>")
     End Sub
 
-    Private Sub Button50Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button50.Click
+    Private Sub Button50_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button50.Click
         SerialPort1.Write("<1 JOIN>")
         SerialPort1.Write("<Z 0 28 0>")
         SerialPort1.Write("<Z 0 29 1>")
@@ -664,7 +664,7 @@ Partial Public Class Form1
         SerialPort1.Write("<a " & Label95.Text & " 0>")
     End Sub
 
-    Private Sub Button58Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button58.Click
+    Private Sub Button58_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button58.Click
         SerialPort1.Write("<1 JOIN>")
         SerialPort1.Write("<Z 0 28 0>")
         SerialPort1.Write("<Z 0 29 1>")
@@ -673,7 +673,7 @@ Partial Public Class Form1
         SerialPort1.Write("<a " & Label94.Text & " 1>")
     End Sub
 
-    Private Sub Button59Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button59.Click
+    Private Sub Button59_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button59.Click
         SerialPort1.Write("<1 JOIN>")
         SerialPort1.Write("<Z 0 28 0>")
         SerialPort1.Write("<Z 0 29 1>")
@@ -691,7 +691,7 @@ Partial Public Class Form1
         SerialPort1.Write("<a " & Label93.Text & " 1>")
     End Sub
 
-    Private Sub Button61Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button61.Click
+    Private Sub Button61_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button61.Click
         SerialPort1.Write("<1 JOIN>")
         SerialPort1.Write("<Z 0 28 0>")
         SerialPort1.Write("<Z 0 29 1>")
