@@ -660,7 +660,7 @@ Partial Public Class Form1
         writer = My.Computer.FileSystem.OpenTextFileWriter("tractiematerieel.txt", True) 'recreate the file
         writer.Close() 'now close it
         'Now write ALL stuff into the file and save it:
-        Dim SaveFileReader As New System.IO.StreamWriter("tractiematerieel.txt", True)
+        Dim file As New System.IO.StreamWriter("tractiematerieel.txt", True)
         Dim ColumnsInGridView As String
         Dim WaardeRij As Integer
         Dim WaardeKolom As Integer
@@ -675,9 +675,9 @@ Partial Public Class Form1
                 ' separator.
                 ColumnsInGridView = ColumnsInGridView & DataGridView1.Rows(WaardeRij).Cells(WaardeKolom).Value & ";" 'write to the file
             Next
-            SaveFileReader.WriteLine(ColumnsInGridView)
+            file.WriteLine(ColumnsInGridView)
         Next
-        SaveFileReader.Close() 'close the previous opened file.
+        file.Close() 'close the previous opened file.
     End Sub
 
     Private Sub Button103_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button103.Click

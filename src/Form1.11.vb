@@ -10,11 +10,11 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub Button96_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button96.Click
         Dim kolom As Integer
-        Dim kolom65 As Integer
+        Dim kolNummer As Integer
         Dim rij2 As Integer
-        Dim lengte5 As Integer
-        Dim writerTempSnelheid As StreamWriter
-        Dim writerTempSnelheidAlles As StreamWriter
+        Dim rijNummer As Integer
+        Dim file As StreamWriter
+        Dim newfile As StreamWriter
         Dim bericht As String
 
         ' TextBox6 holds a 1-based entry number (1 to 200); grid rows are 0-based, so entry 5 is
@@ -32,20 +32,20 @@ Partial Public Class Form1
         ' Deleting the file, when it exists, and then reopening it means the loop below rebuilds it
         ' from scratch instead of appending to old lines.
         If My.Computer.FileSystem.FileExists("tractiematerieel.txt") Then Call My.Computer.FileSystem.DeleteFile("tractiematerieel.txt")
-        writerTempSnelheidAlles = My.Computer.FileSystem.OpenTextFileWriter("tractiematerieel.txt", True)
-        writerTempSnelheidAlles.Close()
-        writerTempSnelheid = New StreamWriter("tractiematerieel.txt", True)
+        newfile = My.Computer.FileSystem.OpenTextFileWriter("tractiematerieel.txt", True)
+        newfile.Close()
+        file = New StreamWriter("tractiematerieel.txt", True)
         Label2.Text = DataGridView1.Rows.Count - 1
-        For lengte5 = 0 To DataGridView1.Rows.Count - 2
+        For rijNummer = 0 To DataGridView1.Rows.Count - 2
             bericht = ""
             ' Each line holds cells 0 to 2, each followed by ";", for example "- - -;3;x;". The
             ' pickers read only the text before the first ";".
-            For kolom65 = 0 To 2
-                bericht = bericht & DataGridView1.Rows(lengte5).Cells(kolom65).Value & ";"
+            For kolNummer = 0 To 2
+                bericht = bericht & DataGridView1.Rows(rijNummer).Cells(kolNummer).Value & ";"
             Next
-            writerTempSnelheid.WriteLine(bericht)
+            file.WriteLine(bericht)
         Next
-        writerTempSnelheid.Close()
+        file.Close()
     End Sub
 
     Private Sub TextBox6_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox6.TextChanged
@@ -97,39 +97,35 @@ Partial Public Class Form1
     End Sub
 
     Private Sub ComboBox6_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox6.GotFocus
-        Dim readerTempSnelheidAlles As StreamReader
+        Dim file As StreamReader
         Dim regel As String
-        Dim woord3() As String
-        Dim bericht3 As String
-        Dim regel3 As String
+        Dim woorden() As String
         ' The list is rebuilt from the file each time the picker gets focus. Item i is the name on
         ' line i, so SelectedIndex is used as a row in DataGridView1. This holds only while the
         ' file lines are in grid order.
         ComboBox6.Items.Clear()
         ' True lets the reader detect the encoding from a byte order mark.
-        readerTempSnelheidAlles = New StreamReader("tractiematerieel.txt", True)
+        file = New StreamReader("tractiematerieel.txt", True)
         regel = ""
-        Do While readerTempSnelheidAlles.Peek <> -1
-            regel = readerTempSnelheidAlles.ReadLine()
-            bericht3 = regel
-            regel3 = bericht3
+        Do While file.Peek <> -1
+            regel = file.ReadLine()
             ' Split on a line with no ";" gives a single element, so even an empty line adds an
             ' item, an empty one.
-            woord3 = regel3.Split(New Char() {";"c})
-            ComboBox6.Items.Add(woord3(0))
+            woorden = regel.Split(New Char() {";"c})
+            ComboBox6.Items.Add(woorden(0))
         Loop
-        readerTempSnelheidAlles.Close()
+        file.Close()
     End Sub
     Private Sub ComboBox6_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox6.SelectedIndexChanged
-        Dim teller3 As Integer
+        Dim rij As Integer
         ' The second picker is emptied so it cannot keep names that no longer match the first
         ' choice. It refills on its next focus.
         ComboBox7.Items.Clear()
-        teller3 = ComboBox6.SelectedIndex
+        rij = ComboBox6.SelectedIndex
 
         ' Cell 1 is the address. It must lie within NumericUpDown2's Minimum and Maximum, or
         ' setting Value throws.
-        NumericUpDown2.Value = DataGridView1.Rows(teller3).Cells(1).Value
+        NumericUpDown2.Value = DataGridView1.Rows(rij).Cells(1).Value
 
         ' The controls on Panel13 are only reset while that panel is shown.
         If Panel13.Visible = True Then
@@ -171,30 +167,26 @@ Partial Public Class Form1
     End Sub
 
     Private Sub ComboBox7_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox7.GotFocus
-        Dim readerTempSnelheidAlles As StreamReader
+        Dim file As StreamReader
         Dim regel As String
-        Dim woord3() As String
-        Dim bericht3 As String
-        Dim regel3 As String
+        Dim woorden() As String
         ComboBox7.Items.Clear()
-        readerTempSnelheidAlles = New StreamReader("tractiematerieel.txt", True)
+        file = New StreamReader("tractiematerieel.txt", True)
         regel = ""
-        Do While readerTempSnelheidAlles.Peek <> -1
-            regel = readerTempSnelheidAlles.ReadLine()
-            bericht3 = regel
-            regel3 = bericht3
-            woord3 = regel3.Split(New Char() {";"c})
-            ComboBox7.Items.Add(woord3(0))
+        Do While file.Peek <> -1
+            regel = file.ReadLine()
+            woorden = regel.Split(New Char() {";"c})
+            ComboBox7.Items.Add(woorden(0))
         Loop
-        readerTempSnelheidAlles.Close()
+        file.Close()
     End Sub
     Private Sub ComboBox7_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox7.SelectedIndexChanged
-        Dim teller3 As Integer
-        teller3 = ComboBox7.SelectedIndex
+        Dim rij As Integer
+        rij = ComboBox7.SelectedIndex
 
         ' Same rule as ComboBox6: the index is a DataGridView1 row and the address must fit
         ' NumericUpDown23.
-        NumericUpDown23.Value = DataGridView1.Rows(teller3).Cells(1).Value
+        NumericUpDown23.Value = DataGridView1.Rows(rij).Cells(1).Value
 
     End Sub
     Private Sub ComboBox7_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ComboBox7.KeyDown

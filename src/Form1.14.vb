@@ -278,11 +278,11 @@ Partial Public Class Form1
 
         ' An existing rijwegen.txt is deleted; a missing one is simply created below.
         If My.Computer.FileSystem.FileExists("rijwegen.txt") Then My.Computer.FileSystem.DeleteFile("rijwegen.txt")
-        Dim NewConfig5 = My.Computer.FileSystem.OpenTextFileWriter("rijwegen.txt", True)
-        NewConfig5.Close()
+        Dim newfile = My.Computer.FileSystem.OpenTextFileWriter("rijwegen.txt", True)
+        newfile.Close()
         ' The file was just recreated empty, so this appending writer effectively rewrites the
         ' whole file.
-        Dim writer5 As New System.IO.StreamWriter("rijwegen.txt", True)
+        Dim file As New System.IO.StreamWriter("rijwegen.txt", True)
         Label2.Text = DataGridView2.Rows.Count - 1
         ' The last grid row is never written. Label2 shows the same count of Rows.Count - 1.
         For o = 0 To DataGridView2.Rows.Count - 2
@@ -292,9 +292,9 @@ Partial Public Class Form1
             For i = 0 To 49
                 line &= DataGridView2.Rows(o).Cells(i).Value & ";"
             Next
-            writer5.WriteLine(line)
+            file.WriteLine(line)
         Next
-        writer5.Close()
+        file.Close()
     End Sub
 
     Private Sub PictureBox26_Click(sender As System.Object, e As System.EventArgs) Handles PictureBox26.Click

@@ -29,11 +29,11 @@ Partial Public Class Form1
         ' fields, each followed by ";", so "a;...;k;" splits back into 12 parts, the last one
         ' empty.
         For n = 0 To DataGridView3.Rows.Count - 2
-            Dim rijweg As String = ""
+            Dim regel As String = ""
               For c = 0 To 10
-                rijweg = rijweg & DataGridView3.Rows(n).Cells(c).Value & ";"
+                regel = regel & DataGridView3.Rows(n).Cells(c).Value & ";"
              Next
-            file.WriteLine(rijweg)
+            file.WriteLine(regel)
         Next n
 
 
@@ -83,11 +83,11 @@ Partial Public Class Form1
         ' Same line format as aspecten.txt: 11 fields per row, each ended by ";", matching the 12
         ' columns Timer12 reads back.
         For n = 0 To DataGridView4.Rows.Count - 2
-            Dim rijweg As String = ""
+            Dim regel As String = ""
             For c = 0 To 10
-                rijweg = rijweg & DataGridView4.Rows(n).Cells(c).Value & ";"
+                regel = regel & DataGridView4.Rows(n).Cells(c).Value & ";"
             Next
-            file.WriteLine(rijweg)
+            file.WriteLine(regel)
         Next n
 
         file.Close()
@@ -123,11 +123,11 @@ Partial Public Class Form1
         Dim file As New System.IO.StreamWriter("instellingen.txt", True)
 
         For n = 0 To DataGridView4.Rows.Count - 2
-            Dim rijweg As String = ""
+            Dim regel As String = ""
             For c = 0 To 10
-                rijweg = rijweg & DataGridView4.Rows(n).Cells(c).Value & ";"
+                regel = regel & DataGridView4.Rows(n).Cells(c).Value & ";"
             Next
-            file.WriteLine(rijweg)
+            file.WriteLine(regel)
         Next n
 
         file.Close()
@@ -145,17 +145,17 @@ Partial Public Class Form1
         DataGridView4.ColumnCount = 12
         DataGridView4.RowCount = 2
 
-        Dim file1 As New System.IO.StreamReader("instellingen.txt", True)
+        Dim file As New System.IO.StreamReader("instellingen.txt", True)
         Dim s() As String
 
         DataGridView4.Rows.Clear()
-        Do While file1.Peek <> -1
-            Dim Line As String = file1.ReadLine
+        Do While file.Peek <> -1
+            Dim Line As String = file.ReadLine
             s = Split(Line, ";")
             DataGridView4.Rows.Add(s)
         Loop
 
-        file1.Close()
+        file.Close()
 
         ' Cell values are strings read from the file. The comparisons with 1 and 128 below rely on
         ' VB converting them to numbers, so a non-numeric entry throws.
@@ -535,18 +535,18 @@ Partial Public Class Form1
         DataGridView2.ColumnCount = 51
         DataGridView2.RowCount = 110
 
-        Dim file2 As New System.IO.StreamReader("rijwegen.txt", True)
+        Dim file As New System.IO.StreamReader("rijwegen.txt", True)
 
         Dim s() As String
 
         DataGridView2.Rows.Clear()
-        Do While file2.Peek <> -1
-            Dim Line As String = file2.ReadLine
+        Do While file.Peek <> -1
+            Dim Line As String = file.ReadLine
             s = Split(Line, ";")
             DataGridView2.Rows.Add(s)
         Loop
 
-        file2.Close()
+        file.Close()
         Timer15.Enabled = False
     End Sub
 
@@ -732,11 +732,11 @@ Partial Public Class Form1
         Dim file As New System.IO.StreamWriter("instellingen.txt", True)
 
         For n = 0 To DataGridView4.Rows.Count - 2
-            Dim rijweg As String = ""
+            Dim regel As String = ""
             For c = 0 To 10
-                rijweg = rijweg & DataGridView4.Rows(n).Cells(c).Value & ";"
+                regel = regel & DataGridView4.Rows(n).Cells(c).Value & ";"
             Next
-            file.WriteLine(rijweg)
+            file.WriteLine(regel)
         Next n
 
         file.Close()

@@ -51,24 +51,24 @@ Partial Public Class Form1
         ' DeleteFile runs only when the file exists. The path is relative to the current working
         ' directory.
         If My.Computer.FileSystem.FileExists("instellingen.txt") Then My.Computer.FileSystem.DeleteFile("instellingen.txt")
-        Dim backupLogFile3 As StreamWriter
-        Dim backupLogFile2 As StreamWriter
+        Dim file As StreamWriter
+        Dim newfile As StreamWriter
         ' Opening in append mode and closing at once leaves an empty file, so the next writer
         ' appends to a fresh file.
-        backupLogFile2 = My.Computer.FileSystem.OpenTextFileWriter("instellingen.txt", True)
-        backupLogFile2.Close()
-        backupLogFile3 = New StreamWriter("instellingen.txt", True)
+        newfile = My.Computer.FileSystem.OpenTextFileWriter("instellingen.txt", True)
+        newfile.Close()
+        file = New StreamWriter("instellingen.txt", True)
         ' Count - 2 leaves out the last grid row. Each line holds cells 0 to 10, each followed by
         ' ";", so eleven values give eleven fields with a trailing separator. A cell holding
         ' Nothing gives an empty field.
         For i = 0 To DataGridView4.Rows.Count() - 2
-            Dim k As String = ""
+            Dim regel As String = ""
             For b = 0 To 10
-                k = k & DataGridView4.Rows(i).Cells(b).Value & ";"
+                regel = regel & DataGridView4.Rows(i).Cells(b).Value & ";"
             Next
-            backupLogFile3.WriteLine(k)
+            file.WriteLine(regel)
         Next
-        backupLogFile3.Close()
+        file.Close()
     End Sub
 
 
@@ -85,19 +85,19 @@ Partial Public Class Form1
 
         ' Same rule as in the Aan handler: an existing instellingen.txt is deleted first.
         If My.Computer.FileSystem.FileExists("instellingen.txt") Then My.Computer.FileSystem.DeleteFile("instellingen.txt")
-        Dim backupLogFile3 As StreamWriter
-        Dim backupLogFile2 As StreamWriter
-        backupLogFile2 = My.Computer.FileSystem.OpenTextFileWriter("instellingen.txt", True)
-        backupLogFile2.Close()
-        backupLogFile3 = New StreamWriter("instellingen.txt", True)
+        Dim file As StreamWriter
+        Dim newfile As StreamWriter
+        newfile = My.Computer.FileSystem.OpenTextFileWriter("instellingen.txt", True)
+        newfile.Close()
+        file = New StreamWriter("instellingen.txt", True)
         For i = 0 To DataGridView4.Rows.Count() - 2
-            Dim k As String = ""
+            Dim regel As String = ""
             For b = 0 To 10
-                k = k & DataGridView4.Rows(i).Cells(b).Value & ";"
+                regel = regel & DataGridView4.Rows(i).Cells(b).Value & ";"
             Next
-            backupLogFile3.WriteLine(k)
+            file.WriteLine(regel)
         Next
-        backupLogFile3.Close()
+        file.Close()
     End Sub
 
 
