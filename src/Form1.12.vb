@@ -43,21 +43,21 @@ Partial Public Class Form1
         TextBox26.Text = DataGridView2.Rows(TextBox7.Text + 1).Cells(25).Value
         ' The cell stores a 1-based choice, so stored 3 selects item index 2. A stored 0 gives -1,
         ' which leaves the box with nothing selected. A value beyond the item count throws.
-        ComboBox8.SelectedIndex = CInt(DataGridView2.Rows(TextBox7.Text + 1).Cells(26).Value - 1)
+        ComboBox8.SelectedIndex = DataGridView2.Rows(TextBox7.Text + 1).Cells(26).Value - 1
         TextBox27.Text = DataGridView2.Rows(TextBox7.Text + 1).Cells(27).Value
-        ComboBox9.SelectedIndex = CInt(DataGridView2.Rows(TextBox7.Text + 1).Cells(28).Value - 1)
+        ComboBox9.SelectedIndex = DataGridView2.Rows(TextBox7.Text + 1).Cells(28).Value - 1
         TextBox29.Text = DataGridView2.Rows(TextBox7.Text + 1).Cells(29).Value
-        ComboBox11.SelectedIndex = CInt(DataGridView2.Rows(TextBox7.Text + 1).Cells(30).Value - 1)
+        ComboBox11.SelectedIndex = DataGridView2.Rows(TextBox7.Text + 1).Cells(30).Value - 1
         TextBox28.Text = DataGridView2.Rows(TextBox7.Text + 1).Cells(31).Value
-        ComboBox10.SelectedIndex = CInt(DataGridView2.Rows(TextBox7.Text + 1).Cells(32).Value - 1)
+        ComboBox10.SelectedIndex = DataGridView2.Rows(TextBox7.Text + 1).Cells(32).Value - 1
         TextBox31.Text = DataGridView2.Rows(TextBox7.Text + 1).Cells(33).Value
-        ComboBox13.SelectedIndex = CInt(DataGridView2.Rows(TextBox7.Text + 1).Cells(34).Value - 1)
+        ComboBox13.SelectedIndex = DataGridView2.Rows(TextBox7.Text + 1).Cells(34).Value - 1
         TextBox30.Text = DataGridView2.Rows(TextBox7.Text + 1).Cells(35).Value
-        ComboBox12.SelectedIndex = CInt(DataGridView2.Rows(TextBox7.Text + 1).Cells(36).Value - 1)
+        ComboBox12.SelectedIndex = DataGridView2.Rows(TextBox7.Text + 1).Cells(36).Value - 1
         TextBox32.Text = DataGridView2.Rows(TextBox7.Text + 1).Cells(37).Value
-        ComboBox14.SelectedIndex = CInt(DataGridView2.Rows(TextBox7.Text + 1).Cells(38).Value - 1)
+        ComboBox14.SelectedIndex = DataGridView2.Rows(TextBox7.Text + 1).Cells(38).Value - 1
         TextBox33.Text = DataGridView2.Rows(TextBox7.Text + 1).Cells(39).Value
-        ComboBox15.SelectedIndex = CInt(DataGridView2.Rows(TextBox7.Text + 1).Cells(40).Value - 1)
+        ComboBox15.SelectedIndex = DataGridView2.Rows(TextBox7.Text + 1).Cells(40).Value - 1
         ' The cell value is converted to Boolean, so 0 unchecks and any other number checks.
         CheckBox9.Checked = DataGridView2.Rows(TextBox7.Text + 1).Cells(41).Value
         CheckBox10.Checked = DataGridView2.Rows(TextBox7.Text + 1).Cells(42).Value

@@ -57,9 +57,9 @@ Partial Public Class Form1
 
     End Sub
     ''' <summary>
-    ''' Recomputes signal 1's address and green/red state when its aspect changes. CDbl throws
-    ''' InvalidCastException if TextBox26 is empty or not numeric, so TextBox26 must hold a number
-    ''' before the aspect can change.
+    ''' Recomputes signal 1's address and green/red state when its aspect changes. The subtraction
+    ''' throws InvalidCastException if TextBox26 is empty or not numeric, so TextBox26 must hold a
+    ''' number before the aspect can change.
     ''' </summary>
     Private Sub ComboBox8_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox8.SelectedIndexChanged
         Button125.BackColor = Color.Khaki
@@ -71,7 +71,7 @@ Partial Public Class Form1
         ' Each base address owns four consecutive outputs: (base - 1) * 4 + 1 gives the first, and
         ' the Select Case below adds 0 to 3. Base 3 gives outputs 9 to 12, base 0 gives -3 to 0,
         ' and base 511 gives 2041 to 2044.
-        Sein1PosAdres = (CDbl(TextBox26.Text) - 1) * 4 + 1
+        Sein1PosAdres = (TextBox26.Text - 1) * 4 + 1
         ' Aspect n adds (n - 1) \ 2 to the address, and only even aspects set green (1). On base
         ' 3, aspect 4 gives address 10 with Select1Groen1Rood0 = 1, and aspect 5 gives 11 with 0.
         Select Case Sein1
@@ -111,7 +111,7 @@ Partial Public Class Form1
         Button125.BackColor = Color.Khaki
         Sein2 = ComboBox9.SelectedIndex
         Sein2 = Sein2 + 1
-        Sein2PosAdres = (CDbl(TextBox27.Text) - 1) * 4 + 1
+        Sein2PosAdres = (TextBox27.Text - 1) * 4 + 1
         Select Case Sein2
 
             Case 1
@@ -149,7 +149,7 @@ Partial Public Class Form1
         Button125.BackColor = Color.Khaki
         Sein3 = ComboBox11.SelectedIndex
         Sein3 = Sein3 + 1
-        Sein3PosAdres = (CDbl(TextBox29.Text) - 1) * 4 + 1
+        Sein3PosAdres = (TextBox29.Text - 1) * 4 + 1
         Select Case Sein3
 
             Case 1
@@ -183,7 +183,7 @@ Partial Public Class Form1
         Button125.BackColor = Color.Khaki
         Sein4 = ComboBox10.SelectedIndex
         Sein4 = Sein4 + 1
-        Sein4PosAdres = (CDbl(TextBox28.Text) - 1) * 4 + 1
+        Sein4PosAdres = (TextBox28.Text - 1) * 4 + 1
         Select Case Sein4
 
             Case 1
@@ -221,7 +221,7 @@ Partial Public Class Form1
         Button125.BackColor = Color.Khaki
         Sein5 = ComboBox13.SelectedIndex
         Sein5 = Sein5 + 1
-        Sein5PosAdres = (CDbl(TextBox31.Text) - 1) * 4 + 1
+        Sein5PosAdres = (TextBox31.Text - 1) * 4 + 1
         Select Case Sein5
 
             Case 1
@@ -259,7 +259,7 @@ Partial Public Class Form1
         Button125.BackColor = Color.Khaki
         Sein6 = ComboBox12.SelectedIndex
         Sein6 = Sein6 + 1
-        Sein6PosAdres = (CDbl(TextBox30.Text) - 1) * 4 + 1
+        Sein6PosAdres = (TextBox30.Text - 1) * 4 + 1
         Select Case Sein6
 
             Case 1
@@ -297,7 +297,7 @@ Partial Public Class Form1
         Button125.BackColor = Color.Khaki
         Sein7 = ComboBox14.SelectedIndex
         Sein7 = Sein7 + 1
-        Sein7PosAdres = (CDbl(TextBox32.Text) - 1) * 4 + 1
+        Sein7PosAdres = (TextBox32.Text - 1) * 4 + 1
         Select Case Sein7
 
             Case 1
@@ -336,7 +336,7 @@ Partial Public Class Form1
         Button125.BackColor = Color.Khaki
         Sein8 = ComboBox15.SelectedIndex
         Sein8 = Sein8 + 1
-        Sein8PosAdres = (CDbl(TextBox33.Text) - 1) * 4 + 1
+        Sein8PosAdres = (TextBox33.Text - 1) * 4 + 1
         Select Case Sein8
 
             Case 1
@@ -378,21 +378,21 @@ Partial Public Class Form1
             ' Assigning Text raises TextChanged again from inside this handler. The nested call
             ' sees the clamped value and computes the address, and then this call computes it
             ' again with the same result.
-            If CDbl(TextBox26.Text) > 511 Then TextBox26.Text = CStr(511)
-            If CDbl(TextBox26.Text) < 0 Then TextBox26.Text = CStr(0)
+            If TextBox26.Text > 511 Then TextBox26.Text = "511"
+            If TextBox26.Text < 0 Then TextBox26.Text = "0"
         Else
             ' Empty text is not numeric either, so clearing the box before typing a new number
             ' shows this message and puts 0 back.
             MessageBox.Show("Vul alleen getal in 0 t/m 511", "BelreVel")
-            TextBox26.Text = CStr(0)
+            TextBox26.Text = "0"
         End If
 
-        ' This runs after the clamp above, so CDbl on the next line always sees a number from 0 to
-        ' 511. The formula and table must stay the same as in ComboBox8_SelectedIndexChanged,
+        ' This runs after the clamp above, so the subtraction on the next line always sees a number
+        ' from 0 to 511. The formula and table must stay the same as in ComboBox8_SelectedIndexChanged,
         ' because whichever handler runs last decides Sein1PosAdres.
         Sein1 = ComboBox8.SelectedIndex
         Sein1 = Sein1 + 1
-        Sein1PosAdres = (CDbl(TextBox26.Text) - 1) * 4 + 1
+        Sein1PosAdres = (TextBox26.Text - 1) * 4 + 1
         Select Case Sein1
 
             Case 1
@@ -428,16 +428,16 @@ Partial Public Class Form1
     Private Sub TextBox27_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox27.TextChanged
         Button125.BackColor = Color.Khaki
         If IsNumeric(TextBox27.Text) = True Then
-            If CDbl(TextBox27.Text) > 511 Then TextBox27.Text = CStr(511)
-            If CDbl(TextBox27.Text) < 0 Then TextBox27.Text = CStr(0)
+            If TextBox27.Text > 511 Then TextBox27.Text = "511"
+            If TextBox27.Text < 0 Then TextBox27.Text = "0"
         Else
             MessageBox.Show("Vul alleen getal in 0 t/m 511", "BelreVel")
-            TextBox27.Text = CStr(0)
+            TextBox27.Text = "0"
         End If
 
         Sein2 = ComboBox9.SelectedIndex
         Sein2 = Sein2 + 1
-        Sein2PosAdres = (CDbl(TextBox27.Text) - 1) * 4 + 1
+        Sein2PosAdres = (TextBox27.Text - 1) * 4 + 1
         Select Case Sein2
 
             Case 1
@@ -473,16 +473,16 @@ Partial Public Class Form1
     Private Sub TextBox29_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox29.TextChanged
         Button125.BackColor = Color.Khaki
         If IsNumeric(TextBox29.Text) = True Then
-            If CDbl(TextBox29.Text) > 511 Then TextBox29.Text = CStr(511)
-            If CDbl(TextBox29.Text) < 0 Then TextBox29.Text = CStr(0)
+            If TextBox29.Text > 511 Then TextBox29.Text = "511"
+            If TextBox29.Text < 0 Then TextBox29.Text = "0"
         Else
             MessageBox.Show("Vul alleen getal in 0 t/m 511", "BelreVel")
-            TextBox29.Text = CStr(0)
+            TextBox29.Text = "0"
         End If
 
         Sein3 = ComboBox11.SelectedIndex
         Sein3 = Sein3 + 1
-        Sein3PosAdres = (CDbl(TextBox29.Text) - 1) * 4 + 1
+        Sein3PosAdres = (TextBox29.Text - 1) * 4 + 1
         Select Case Sein3
 
             Case 1
@@ -518,16 +518,16 @@ Partial Public Class Form1
     Private Sub TextBox28_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox28.TextChanged
         Button125.BackColor = Color.Khaki
         If IsNumeric(TextBox28.Text) = True Then
-            If CDbl(TextBox28.Text) > 511 Then TextBox28.Text = CStr(511)
-            If CDbl(TextBox28.Text) < 0 Then TextBox28.Text = CStr(0)
+            If TextBox28.Text > 511 Then TextBox28.Text = "511"
+            If TextBox28.Text < 0 Then TextBox28.Text = "0"
         Else
             MessageBox.Show("Vul alleen getal in 0 t/m 511", "BelreVel")
-            TextBox28.Text = CStr(0)
+            TextBox28.Text = "0"
         End If
 
         Sein4 = ComboBox10.SelectedIndex
         Sein4 = Sein4 + 1
-        Sein4PosAdres = (CDbl(TextBox28.Text) - 1) * 4 + 1
+        Sein4PosAdres = (TextBox28.Text - 1) * 4 + 1
         Select Case Sein4
 
             Case 1
@@ -564,16 +564,16 @@ Partial Public Class Form1
     Private Sub TextBox31_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox31.TextChanged
         Button125.BackColor = Color.Khaki
         If IsNumeric(TextBox31.Text) = True Then
-            If CDbl(TextBox31.Text) > 511 Then TextBox31.Text = CStr(511)
-            If CDbl(TextBox31.Text) < 0 Then TextBox31.Text = CStr(0)
+            If TextBox31.Text > 511 Then TextBox31.Text = "511"
+            If TextBox31.Text < 0 Then TextBox31.Text = "0"
         Else
             MessageBox.Show("Vul alleen getal in 0 t/m 511", "BelreVel")
-            TextBox31.Text = CStr(0)
+            TextBox31.Text = "0"
         End If
 
         Sein5 = ComboBox13.SelectedIndex
         Sein5 = Sein5 + 1
-        Sein5PosAdres = (CDbl(TextBox31.Text) - 1) * 4 + 1
+        Sein5PosAdres = (TextBox31.Text - 1) * 4 + 1
         Select Case Sein5
 
             Case 1
@@ -610,15 +610,15 @@ Partial Public Class Form1
     Private Sub TextBox30_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox30.TextChanged
         Button125.BackColor = Color.Khaki
         If IsNumeric(TextBox30.Text) = True Then
-            If CDbl(TextBox30.Text) > 511 Then TextBox30.Text = CStr(511)
-            If CDbl(TextBox30.Text) < 0 Then TextBox30.Text = CStr(0)
+            If TextBox30.Text > 511 Then TextBox30.Text = "511"
+            If TextBox30.Text < 0 Then TextBox30.Text = "0"
         Else
             MessageBox.Show("Vul alleen getal in 0 t/m 511", "BelreVel")
-            TextBox30.Text = CStr(0)
+            TextBox30.Text = "0"
         End If
         Sein6 = ComboBox12.SelectedIndex
         Sein6 = Sein6 + 1
-        Sein6PosAdres = (CDbl(TextBox30.Text) - 1) * 4 + 1
+        Sein6PosAdres = (TextBox30.Text - 1) * 4 + 1
         Select Case Sein6
 
             Case 1
@@ -656,15 +656,15 @@ Partial Public Class Form1
     Private Sub TextBox32_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox32.TextChanged
         Button125.BackColor = Color.Khaki
         If IsNumeric(TextBox32.Text) = True Then
-            If CDbl(TextBox32.Text) > 511 Then TextBox32.Text = CStr(511)
-            If CDbl(TextBox32.Text) < 0 Then TextBox32.Text = CStr(0)
+            If TextBox32.Text > 511 Then TextBox32.Text = "511"
+            If TextBox32.Text < 0 Then TextBox32.Text = "0"
         Else
             MessageBox.Show("Vul alleen getal in 0 t/m 511", "BelreVel")
-            TextBox32.Text = CStr(0)
+            TextBox32.Text = "0"
         End If
         Sein7 = ComboBox14.SelectedIndex
         Sein7 = Sein7 + 1
-        Sein7PosAdres = (CDbl(TextBox32.Text) - 1) * 4 + 1
+        Sein7PosAdres = (TextBox32.Text - 1) * 4 + 1
         Select Case Sein7
 
             Case 1

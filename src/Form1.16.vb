@@ -306,7 +306,7 @@ Partial Public Class Form1
                     StelMeterIn(Label300.Text) '
                     ' DataGridView5 is indexed by decoder address, so it needs a row for every
                     ' address that NumericUpDown2 can select.
-                    DataGridView5.Rows(CInt(NumericUpDown2.Value)).Cells(0).Value = TrackBar2.Value '
+                    DataGridView5.Rows(NumericUpDown2.Value).Cells(0).Value = TrackBar2.Value '
                     ' The speed command is "<t 1 address speed direction>", for example "<t 1 3 40
                     ' 1>" for address 3 at step 40 with Dir1 = 1.
                     SerialPort1.Write("<t 1 " & NumericUpDown2.Value & " " & TrackBar2.Value & " " & Dir1 & ">") '
@@ -331,7 +331,7 @@ Partial Public Class Form1
                     StelMeterIn(Label300.Text) '
                     ' Same address-indexed row and speed command as controller 1, using
                     ' NumericUpDown23 and Dir2.
-                    DataGridView5.Rows(CInt(NumericUpDown23.Value)).Cells(0).Value = TrackBar13.Value '
+                    DataGridView5.Rows(NumericUpDown23.Value).Cells(0).Value = TrackBar13.Value '
                     SerialPort1.Write("<t 1 " & NumericUpDown23.Value & " " & TrackBar13.Value & " " & Dir2 & ">") '
                 End If '
             End If '
@@ -416,12 +416,12 @@ Partial Public Class Form1
                                 ' With DubbelTractie both controllers are zeroed first, so both
                                 ' trackbars and speed boxes read 0.
                                 If DubbelTractie = 1 Then : TrackBar2.Value = 0 : TrackBar13.Value = 0 : TextBox12.Text = "0" : TextBox4.Text = "0" : End If '
-                                DataGridView5.Rows(CInt(NumericUpDown23.Value)).Cells(1).Value = Dir2 : SerialPort1.Write("<t 1 " & NumericUpDown23.Value & " " & 0 & " " & Dir2 & ">") : TextBox4.Text = 0 : TrackBar13.Value = 0 : DataGridView5.Rows(CInt(NumericUpDown23.Value)).Cells(0).Value = TrackBar13.Value '
+                                DataGridView5.Rows(NumericUpDown23.Value).Cells(1).Value = Dir2 : SerialPort1.Write("<t 1 " & NumericUpDown23.Value & " " & 0 & " " & Dir2 & ">") : TextBox4.Text = 0 : TrackBar13.Value = 0 : DataGridView5.Rows(NumericUpDown23.Value).Cells(0).Value = TrackBar13.Value '
                                 '
             Else '
                                 Button92.BackColor = Color.LightSteelBlue : Button90.BackColor = Color.RoyalBlue : PictureBox95.Visible = False : PictureBox96.Visible = True : Dir2 = 1 '
                                 If DubbelTractie = 1 Then : TrackBar2.Value = 0 : TrackBar13.Value = 0 : TextBox12.Text = "0" : TextBox4.Text = "0" : End If '
-                                DataGridView5.Rows(CInt(NumericUpDown23.Value)).Cells(1).Value = Dir2 : SerialPort1.Write("<t 1 " & NumericUpDown23.Value & " " & 0 & " " & Dir2 & ">") : TextBox4.Text = 0 : TrackBar13.Value = 0 : DataGridView5.Rows(CInt(NumericUpDown23.Value)).Cells(0).Value = TrackBar13.Value '
+                                DataGridView5.Rows(NumericUpDown23.Value).Cells(1).Value = Dir2 : SerialPort1.Write("<t 1 " & NumericUpDown23.Value & " " & 0 & " " & Dir2 & ">") : TextBox4.Text = 0 : TrackBar13.Value = 0 : DataGridView5.Rows(NumericUpDown23.Value).Cells(0).Value = TrackBar13.Value '
                                 '
             End If '
                         End If '
@@ -438,9 +438,9 @@ Partial Public Class Form1
                                     ' The speed sent is a fixed 0 with the new Dir1, so the loco
                                     ' is stopped when it reverses. The grid row keeps both
                                     ' direction (cell 1) and speed (cell 0).
-                                    Button27.BackColor = Color.RoyalBlue : Button28.BackColor = Color.LightSteelBlue : PictureBox95.Visible = True : PictureBox96.Visible = False : Dir1 = 0 : DataGridView5.Rows(CInt(NumericUpDown2.Value)).Cells(1).Value = Dir1 : SerialPort1.Write("<t 1 " & NumericUpDown2.Value & " " & 0 & " " & Dir1 & ">") : TextBox12.Text = 0 : TrackBar2.Value = 0 : DataGridView5.Rows(CInt(NumericUpDown2.Value)).Cells(0).Value = TrackBar2.Value : Timer13.Enabled = True
+                                    Button27.BackColor = Color.RoyalBlue : Button28.BackColor = Color.LightSteelBlue : PictureBox95.Visible = True : PictureBox96.Visible = False : Dir1 = 0 : DataGridView5.Rows(NumericUpDown2.Value).Cells(1).Value = Dir1 : SerialPort1.Write("<t 1 " & NumericUpDown2.Value & " " & 0 & " " & Dir1 & ">") : TextBox12.Text = 0 : TrackBar2.Value = 0 : DataGridView5.Rows(NumericUpDown2.Value).Cells(0).Value = TrackBar2.Value : Timer13.Enabled = True
                                 Else
-                                    Button27.BackColor = Color.LightSteelBlue : Button28.BackColor = Color.RoyalBlue : PictureBox95.Visible = False : PictureBox96.Visible = True : Dir1 = 1 : DataGridView5.Rows(CInt(NumericUpDown2.Value)).Cells(1).Value = Dir1 : SerialPort1.Write("<t 1 " & NumericUpDown2.Value & " " & 0 & " " & Dir1 & ">") : TextBox12.Text = 0 : TrackBar2.Value = 0 : DataGridView5.Rows(CInt(NumericUpDown2.Value)).Cells(0).Value = TrackBar2.Value : Timer13.Enabled = True
+                                    Button27.BackColor = Color.LightSteelBlue : Button28.BackColor = Color.RoyalBlue : PictureBox95.Visible = False : PictureBox96.Visible = True : Dir1 = 1 : DataGridView5.Rows(NumericUpDown2.Value).Cells(1).Value = Dir1 : SerialPort1.Write("<t 1 " & NumericUpDown2.Value & " " & 0 & " " & Dir1 & ">") : TextBox12.Text = 0 : TrackBar2.Value = 0 : DataGridView5.Rows(NumericUpDown2.Value).Cells(0).Value = TrackBar2.Value : Timer13.Enabled = True
                                 End If
                             End If
                         End If
@@ -454,8 +454,8 @@ Partial Public Class Form1
                                 ' The side button toggles F0 for whichever controller is selected.
                                 ' The command is "<F address 0 state>", and the state is stored in
                                 ' cell 2 of the address row.
-                                If C1F0 = 1 Then : Button29.BackColor = Color.LightSteelBlue : C1F0 = 0 : Else : Button29.BackColor = Color.RoyalBlue : C1F0 = 1 : End If : SerialPort1.Write("<F " & NumericUpDown2.Value & " 0 " & C1F0 & ">") : DataGridView5.Rows(CInt(NumericUpDown2.Value)).Cells(2).Value = C1F0 '
-                            Else : If C2F0 = 1 Then : Button91.BackColor = Color.LightSteelBlue : C2F0 = 0 : Else : Button91.BackColor = Color.RoyalBlue : C2F0 = 1 : End If : SerialPort1.Write("<F " & NumericUpDown23.Value & " 0 " & C2F0 & ">") : DataGridView5.Rows(CInt(NumericUpDown23.Value)).Cells(2).Value = C2F0
+                                If C1F0 = 1 Then : Button29.BackColor = Color.LightSteelBlue : C1F0 = 0 : Else : Button29.BackColor = Color.RoyalBlue : C1F0 = 1 : End If : SerialPort1.Write("<F " & NumericUpDown2.Value & " 0 " & C1F0 & ">") : DataGridView5.Rows(NumericUpDown2.Value).Cells(2).Value = C1F0 '
+                            Else : If C2F0 = 1 Then : Button91.BackColor = Color.LightSteelBlue : C2F0 = 0 : Else : Button91.BackColor = Color.RoyalBlue : C2F0 = 1 : End If : SerialPort1.Write("<F " & NumericUpDown23.Value & " 0 " & C2F0 & ">") : DataGridView5.Rows(NumericUpDown23.Value).Cells(2).Value = C2F0
                                 '
                             End If
                         End If '
@@ -464,8 +464,8 @@ Partial Public Class Form1
                             If PictureBox92.Visible = True Then ' F1 On/Off Locomotief 1
                                 ' Same toggle for F1, sent as "<F address 1 state>", with the
                                 ' state stored in cell 3.
-                                If C1F1 = 1 Then : Button34.BackColor = Color.LightSteelBlue : C1F1 = 0 : Else : Button34.BackColor = Color.RoyalBlue : C1F1 = 1 : End If : SerialPort1.Write("<F " & NumericUpDown2.Value & " 1 " & C1F1 & ">") : DataGridView5.Rows(CInt(NumericUpDown2.Value)).Cells(3).Value = C1F1 '
-                            Else : If C2F1 = 1 Then : Button85.BackColor = Color.LightSteelBlue : C2F1 = 0 : Else : Button85.BackColor = Color.RoyalBlue : C2F1 = 1 : End If : SerialPort1.Write("<F " & NumericUpDown23.Value & " 1 " & C2F1 & ">") : DataGridView5.Rows(CInt(NumericUpDown23.Value)).Cells(3).Value = C2F1
+                                If C1F1 = 1 Then : Button34.BackColor = Color.LightSteelBlue : C1F1 = 0 : Else : Button34.BackColor = Color.RoyalBlue : C1F1 = 1 : End If : SerialPort1.Write("<F " & NumericUpDown2.Value & " 1 " & C1F1 & ">") : DataGridView5.Rows(NumericUpDown2.Value).Cells(3).Value = C1F1 '
+                            Else : If C2F1 = 1 Then : Button85.BackColor = Color.LightSteelBlue : C2F1 = 0 : Else : Button85.BackColor = Color.RoyalBlue : C2F1 = 1 : End If : SerialPort1.Write("<F " & NumericUpDown23.Value & " 1 " & C2F1 & ">") : DataGridView5.Rows(NumericUpDown23.Value).Cells(3).Value = C2F1
                                 '
                             End If
                         End If

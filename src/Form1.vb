@@ -109,8 +109,8 @@ Partial Public Class Form1
     Friend WithEvents Label24 As System.Windows.Forms.Label
     ''' <summary>
     ''' NumericUpDown.Value is a Decimal kept within Minimum..Maximum. Setting it outside that range
-    ''' from code throws ArgumentOutOfRangeException. CInt on it rounds half to even, so 2.5 becomes
-    ''' 2 and 3.5 becomes 4.
+    ''' from code throws ArgumentOutOfRangeException. Converting it to Integer rounds half to even,
+    ''' so 2.5 becomes 2 and 3.5 becomes 4.
     ''' </summary>
     Friend WithEvents NumericUpDown1 As System.Windows.Forms.NumericUpDown
     Friend WithEvents NumericUpDown2 As System.Windows.Forms.NumericUpDown
