@@ -505,7 +505,7 @@ Partial Public Class Form1
         ComboBox17.Items.Clear()
         ' Rows 2 to 101 of DataGridView2 hold the routes (x + 1). The grid must hold at least 102
         ' rows, which Timer15 sets up with 110.
-        For x = (1) To (100)
+        For x = 1 To 100
             ComboBox17.Items.Add(DataGridView2.Rows(x + 1).Cells(0).Value)
         Next x
         ' Index 0 corresponds to route 1, matching Label197 above and the +1 in
@@ -636,7 +636,7 @@ Partial Public Class Form1
         ' Each decoder number covers four accessory addresses with two states each, giving the
         ' eight aspects in ComboBox16. The base address is (decoder - 1) * 4 + 1; for example,
         ' decoder 3 gives 9.
-        Dim TXTNummer As Integer = (((TextBox2.Text - 1) * 4) + 1)
+        Dim TXTNummer As Integer = ((TextBox2.Text - 1) * 4) + 1
 
         Dim MSgTxt As Integer
 
