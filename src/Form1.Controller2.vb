@@ -84,6 +84,29 @@ Partial Public Class Form1
             Button82.BackColor = Color.LightSteelBlue
         End If
 
+        ' F8 to F28 are all read for the new address, so NumericUpDown24_ValueChanged shows and
+        ' Button86 toggles the state of this address whichever function is picked later.
+        C2F8 = DataGridView5.Rows(NumericUpDown23.Value).Cells(10).Value
+        C2F9 = DataGridView5.Rows(NumericUpDown23.Value).Cells(11).Value
+        C2F10 = DataGridView5.Rows(NumericUpDown23.Value).Cells(12).Value
+        C2F11 = DataGridView5.Rows(NumericUpDown23.Value).Cells(13).Value
+        C2F12 = DataGridView5.Rows(NumericUpDown23.Value).Cells(14).Value
+        C2F13 = DataGridView5.Rows(NumericUpDown23.Value).Cells(15).Value
+        C2F14 = DataGridView5.Rows(NumericUpDown23.Value).Cells(16).Value
+        C2F15 = DataGridView5.Rows(NumericUpDown23.Value).Cells(17).Value
+        C2F16 = DataGridView5.Rows(NumericUpDown23.Value).Cells(18).Value
+        C2F17 = DataGridView5.Rows(NumericUpDown23.Value).Cells(19).Value
+        C2F18 = DataGridView5.Rows(NumericUpDown23.Value).Cells(20).Value
+        C2F19 = DataGridView5.Rows(NumericUpDown23.Value).Cells(21).Value
+        C2F20 = DataGridView5.Rows(NumericUpDown23.Value).Cells(22).Value
+        C2F21 = DataGridView5.Rows(NumericUpDown23.Value).Cells(23).Value
+        C2F22 = DataGridView5.Rows(NumericUpDown23.Value).Cells(24).Value
+        C2F23 = DataGridView5.Rows(NumericUpDown23.Value).Cells(25).Value
+        C2F24 = DataGridView5.Rows(NumericUpDown23.Value).Cells(26).Value
+        C2F25 = DataGridView5.Rows(NumericUpDown23.Value).Cells(27).Value
+        C2F26 = DataGridView5.Rows(NumericUpDown23.Value).Cells(28).Value
+        C2F27 = DataGridView5.Rows(NumericUpDown23.Value).Cells(29).Value
+        C2F28 = DataGridView5.Rows(NumericUpDown23.Value).Cells(30).Value
         ' F0 to F7 each have their own button, but F8 to F28 share Button86, which shows only the
         ' function chosen in NumericUpDown24. For example, a value of 12 reads C2F12 from column
         ' 14.

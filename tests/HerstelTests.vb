@@ -11,6 +11,17 @@ Public Class HerstelTests
                      venster.NumericUpDown23.Value = 2
                      venster.Button92.PerformClick()
                      Assert.Equal("<t 1 2 0 0>", centrale.Ontvangen().Last())
+                     venster.NumericUpDown24.Value = 20
+                     venster.Button86.PerformClick()
+                     venster.NumericUpDown24.Value = 28
+                     venster.NumericUpDown23.Value = 4
+                     Wacht(100)
+                     venster.NumericUpDown24.Value = 20
+                     Assert.Equal(Color.LightSteelBlue, venster.Button86.BackColor)
+                     venster.Button86.PerformClick()
+                     Assert.Equal("<F 4 20 1>", centrale.Ontvangen().Last())
+                     venster.NumericUpDown23.Value = 2
+                     Wacht(100)
 
                      Schuif(venster.TrackBar2, 0)
                      venster.Button81.PerformClick()
